@@ -1,0 +1,77 @@
+Public Class frmCaloriesRide
+    Public lCaloriesBurned As Long = 0
+
+    ''' <summary>
+    ''' Whitespace-only boxes count as empty. Numbers are not checked, so non-numeric text still
+    ''' fails later in the conversions.
+    ''' </summary>
+    Private Function AllFilled() As Boolean
+        Dim bRetVal As Boolean = False
+        If Len(Trim(txtAvgSpeed.Text)) > 0 AndAlso Len(Trim(txtBikeWeight.Text)) > 0 AndAlso _
+        Len(Trim(txtWeight.Text)) > 0 AndAlso Len(Trim(txtDistance.Text)) > 0 AndAlso _
+        Len(Trim(txtTime.Text)) > 0 Then
+            bRetVal = True
+        End If
+        AllFilled = bRetVal
+    End Function
+
+    Private Sub btnDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnCompute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompute.Click
+        If Not AllFilled() Then
+            MessageBox.Show("There is some information missing.  Please fill in all boxes.", _
+                "Problem", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
+
+        ' Ride minutes from distance and speed, e.g. 15 * 60 / 15 = 60. A zero speed makes this
+        ' infinite.
+        Dim dHours As Double = CType(CType(txtDistance.Text.ToString, Double) * 60 / CType(txtAvgSpeed.Text.ToString, Double), Double)
+        ' Rate per minute per pound rises exponentially with speed, e.g. at 15: 0.01418 * e^1.38 -
+        ' 0.0003 ≈ 0.0561.
+        Dim dCalPerMinPerPound As Double = CType(0.01418 * Math.Exp(0.092 * CType(txtAvgSpeed.Text.ToString, Double)), Double)
+        dCalPerMinPerPound = dCalPerMinPerPound - 0.0003
+
+        ' Rider plus bike weight, times minutes, times rate, e.g. 200 * 60 * 0.0561 ≈ 673.
+        lCaloriesBurned = CType((CType(txtWeight.Text.ToString, Double) + CType(txtBikeWeight.Text.ToString, Double)) * dHours * dCalPerMinPerPound, Long)
+        lblCalories.Text = FormatNumber(lCaloriesBurned, 0)
+        If frmStart.cOptions.Imperial Then
+            lblFat.Text = FormatNumber(lCaloriesBurned / 3500, 2) & " lb"
+        Else
+            ' 3500 per pound divided by about 2.2046 pounds per kilogram.
+            lblFat.Text = FormatNumber(lCaloriesBurned / 1587.57, 2) & " kg"
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Recompute only once every box is filled, so partial entry raises no message box.
+    ''' </summary>
+    Private Sub txtWeight_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtWeight.LostFocus
+        If AllFilled() Then
+            btnCompute_Click(sender, e)
+        End If
+    End Sub
+    Private Sub txtBikeWeight_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBikeWeight.LostFocus
+        If AllFilled() Then
+            btnCompute_Click(sender, e)
+        End If
+    End Sub
+    Private Sub txtTime_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtTime.LostFocus
+        If AllFilled() Then
+            btnCompute_Click(sender, e)
+        End If
+    End Sub
+    Private Sub txtDistance_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDistance.LostFocus
+        If AllFilled() Then
+            btnCompute_Click(sender, e)
+        End If
+    End Sub
+    Private Sub txtAvgSpeed_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtAvgSpeed.LostFocus
+        If AllFilled() Then
+            btnCompute_Click(sender, e)
+        End If
+    End Sub
+End Class
