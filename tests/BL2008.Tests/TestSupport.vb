@@ -1,0 +1,81 @@
+Imports System.IO
+
+' The forms share the process's current folder and database file, so tests run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Gives each test its own empty database folder, made from the schema that ships with the program.
+''' </summary>
+Friend Module TestSupport
+
+    Friend Function NewDatabase() As String
+        Dim sDir As String = Path.Combine(Path.GetTempPath(), "bl2008-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(sDir)
+        Environment.CurrentDirectory = sDir
+        AppDomain.CurrentDomain.SetData("DataDirectory", sDir)
+        Return sDir
+    End Function
+
+    ''' <summary>
+    ''' Runs SQL on the test's database, with ? parameters in order, and returns the first value.
+    ''' </summary>
+    Friend Function Sql(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As Object
+        Dim conn As New OleDb.OleDbConnection(My.Settings.conn)
+        conn.Open()
+        Dim cmd As New OleDb.OleDbCommand(sSQL, conn)
+        For Each o As Object In aValues
+            cmd.Parameters.AddWithValue("?", o)
+        Next
+        Dim oResult As Object = cmd.ExecuteScalar()
+        conn.Close()
+        Return oResult
+    End Function
+
+End Module
+
+''' <summary>
+''' Answers the modal dialogs a test's path opens: each step waits for an open modal form whose
+''' caption starts with its text, then acts on it (sets a DialogResult, fills and clicks).
+''' </summary>
+Friend Class DialogDriver
+    Implements IDisposable
+
+    Private WithEvents tmr As New Timer With {.Interval = 50}
+    Private qSteps As New Queue(Of KeyValuePair(Of String, Action(Of Form)))
+
+    Public Sub New()
+        tmr.Start()
+    End Sub
+
+    Public Function Answer(ByVal sCaption As String, ByVal act As Action(Of Form)) As DialogDriver
+        qSteps.Enqueue(New KeyValuePair(Of String, Action(Of Form))(sCaption, act))
+        Return Me
+    End Function
+
+    Public Function Answer(ByVal sCaption As String, ByVal result As DialogResult) As DialogDriver
+        Return Answer(sCaption, Sub(f) f.DialogResult = result)
+    End Function
+
+    Public ReadOnly Property Pending As Integer
+        Get
+            Return qSteps.Count
+        End Get
+    End Property
+
+    Private Sub tmr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmr.Tick
+        If qSteps.Count = 0 Then Return
+        Dim stp = qSteps.Peek()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f.Modal AndAlso f.Visible AndAlso f.Text.StartsWith(stp.Key) Then
+                qSteps.Dequeue()
+                stp.Value(f)
+                Return
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        tmr.Stop()
+        tmr.Dispose()
+    End Sub
+End Class
