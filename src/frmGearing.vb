@@ -274,7 +274,7 @@ Public Class frmGearing
             WheelSize = MM2Inch(WheelSize)
         End If
 
-        ' Only cogs 1 to 10 are filled in for each chainring.
+        ' Each chainring gets a gear for each of the eleven cogs.
         Me.lbl1_1.Text = DisplayResults(Me.txtCR1.Text, Me.txtCog1.Text, WheelSize)
         Me.lbl1_2.Text = DisplayResults(Me.txtCR1.Text, Me.txtCog2.Text, WheelSize)
         Me.lbl1_3.Text = DisplayResults(Me.txtCR1.Text, Me.txtCog3.Text, WheelSize)
@@ -285,6 +285,7 @@ Public Class frmGearing
         Me.lbl1_8.Text = DisplayResults(Me.txtCR1.Text, Me.txtCog8.Text, WheelSize)
         Me.lbl1_9.Text = DisplayResults(Me.txtCR1.Text, Me.txtCog9.Text, WheelSize)
         Me.lbl1_10.Text = DisplayResults(Me.txtCR1.Text, Me.txtCog10.Text, WheelSize)
+        Me.lbl1_11.Text = DisplayResults(Me.txtCR1.Text, Me.txtCog11.Text, WheelSize)
 
         Me.lbl2_1.Text = DisplayResults(Me.txtCR2.Text, Me.txtCog1.Text, WheelSize)
         Me.lbl2_2.Text = DisplayResults(Me.txtCR2.Text, Me.txtCog2.Text, WheelSize)
@@ -296,6 +297,7 @@ Public Class frmGearing
         Me.lbl2_8.Text = DisplayResults(Me.txtCR2.Text, Me.txtCog8.Text, WheelSize)
         Me.lbl2_9.Text = DisplayResults(Me.txtCR2.Text, Me.txtCog9.Text, WheelSize)
         Me.lbl2_10.Text = DisplayResults(Me.txtCR2.Text, Me.txtCog10.Text, WheelSize)
+        Me.lbl2_11.Text = DisplayResults(Me.txtCR2.Text, Me.txtCog11.Text, WheelSize)
 
         Me.lbl3_1.Text = DisplayResults(Me.txtCR3.Text, Me.txtCog1.Text, WheelSize)
         Me.lbl3_2.Text = DisplayResults(Me.txtCR3.Text, Me.txtCog2.Text, WheelSize)
@@ -307,6 +309,7 @@ Public Class frmGearing
         Me.lbl3_8.Text = DisplayResults(Me.txtCR3.Text, Me.txtCog8.Text, WheelSize)
         Me.lbl3_9.Text = DisplayResults(Me.txtCR3.Text, Me.txtCog9.Text, WheelSize)
         Me.lbl3_10.Text = DisplayResults(Me.txtCR3.Text, Me.txtCog10.Text, WheelSize)
+        Me.lbl3_11.Text = DisplayResults(Me.txtCR3.Text, Me.txtCog11.Text, WheelSize)
 
         'chain percent difference
         lblCRDiff1.Text = MakePercent(Me.txtCR2.Text, Me.txtCR1.Text)
