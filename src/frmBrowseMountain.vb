@@ -262,7 +262,7 @@ Public Class frmBrowseMountain
 
         ' OLE DB matches "?" markers by position, so the parameter name given below is ignored and
         ' only the order of Add calls matters.
-        sqlstring = "DELETE KeyOrder FROM tblLogRoad WHERE KeyOrder=?"
+        sqlstring = "DELETE KeyOrder FROM tblLogMountain WHERE KeyOrder=?"
 
         connmydb = New System.Data.OleDb.OleDbConnection(My.Settings.conn)
         connmydb.Open()

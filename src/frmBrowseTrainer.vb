@@ -130,7 +130,7 @@ Public Class frmBrowseTrainer
         curRowNumber = Me.dgBrowse.CurrentCellAddress.Y
         ' OleDb binds ? parameters by position, so the name given to AddWithValue is not used to
         ' match them.
-        sql2 = "DELETE KeyOrder FROM tblLogRoad WHERE KeyOrder=?"
+        sql2 = "DELETE KeyOrder FROM trainers WHERE KeyOrder=?"
         cnn2 = New System.Data.OleDb.OleDbConnection(My.Settings.conn)
         cnn2.Open()
         cmd = New OleDb.OleDbCommand(sql2, cnn2)
