@@ -65,12 +65,12 @@ Namespace Global.System.Data.OleDb
             Me.Connection = connection
         End Sub
 
-        ''' <summary>
-        ''' Returns the number of rows inserted, changed or deleted.
-        ''' </summary>
         ' Each SQLite command is disposed once run (a reader's when the reader closes), because
         ' SQLite keeps the file open after Close while a command is left undisposed.
 
+        ''' <summary>
+        ''' Returns the number of rows inserted, changed or deleted.
+        ''' </summary>
         Public Function ExecuteNonQuery() As Integer
             Using cmd As Mono.Data.Sqlite.SqliteCommand = SqliteCommand()
                 Return cmd.ExecuteNonQuery()
