@@ -3,7 +3,7 @@ Public Class frmStats2
     Public bRoad, bByMonth As Boolean       'road vs offroad
     Public aBDate() As Date  'for beginning date of each month/week
     Public aEDate() As Date 'for ending date of each month/week
-    Dim aDist() As Long
+    Dim aDist() As Double
     Dim aAvgSp() As Double
     Dim aTime() As Double ' in hours
     Dim aDispTime() As String
