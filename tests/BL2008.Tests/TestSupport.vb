@@ -17,18 +17,27 @@ Friend Module TestSupport
     End Function
 
     ''' <summary>
-    ''' Runs SQL on the test's database, with ? parameters in order, and returns the first value.
+    ''' The program's main window as it runs it: the default instance of frmStart, made anew.
+    ''' </summary>
+    Friend Function StartForm() As frmStart
+        BL2008.My.MyProject.Forms.frmStart = Nothing
+        Return BL2008.My.MyProject.Forms.frmStart
+    End Function
+
+    ''' <summary>
+    ''' Reads the test's database straight through SQLite (the file the OleDb stand-in keeps),
+    ''' with ? parameters in order, and returns the first value.
     ''' </summary>
     Friend Function Sql(ByVal sSQL As String, ByVal ParamArray aValues() As Object) As Object
-        Dim conn As New OleDb.OleDbConnection(My.Settings.conn)
-        conn.Open()
-        Dim cmd As New OleDb.OleDbCommand(sSQL, conn)
-        For Each o As Object In aValues
-            cmd.Parameters.AddWithValue("?", o)
-        Next
-        Dim oResult As Object = cmd.ExecuteScalar()
-        conn.Close()
-        Return oResult
+        Using conn As New Mono.Data.Sqlite.SqliteConnection("Data Source=bikelog.mdb")
+            conn.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(sSQL, conn)
+                For Each o As Object In aValues
+                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = o})
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
     End Function
 
 End Module
@@ -68,7 +77,7 @@ Friend Class DialogDriver
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal AndAlso f.Visible AndAlso f.Text.StartsWith(stp.Key) Then
                 qSteps.Dequeue()
-                stp.Value(f)
+                stp.Value.Invoke(f)
                 Return
             End If
         Next
