@@ -167,7 +167,7 @@ Partial Class frmBrowsePersonal
         '
         Me.PersonalBindingNavigator.AddNewItem = Nothing
         Me.PersonalBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.PersonalBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.PersonalBindingNavigator.DeleteItem = Nothing
         Me.PersonalBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorDeleteItem, Me.btnFilterEntries, Me.btnRemoveFilter})
         Me.PersonalBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.PersonalBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem

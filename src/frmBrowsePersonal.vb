@@ -100,7 +100,10 @@ Public Class frmBrowsePersonal
         If bCancel = 3 Then
             Me.PersonalTableAdapter.Fill(Me.PersonalDataSet.Personal)
             lastRow = DataGridView1.RowCount - 1
-            DataGridView1.CurrentCell = DataGridView1.Rows(lastRow).Cells(0)
+            ' Deleting the only entry leaves no row to select.
+            If lastRow >= 0 Then
+                DataGridView1.CurrentCell = DataGridView1.Rows(lastRow).Cells(0)
+            End If
         Else
             Me.PersonalTableAdapter.Fill(Me.PersonalDataSet.Personal)
             DataGridView1.CurrentCell = DataGridView1.Rows(rownumber).Cells(0)

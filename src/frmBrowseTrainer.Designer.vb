@@ -268,7 +268,7 @@ Partial Class frmBrowseTrainer
         Me.TrainersBindingNavigator.AddNewItem = Nothing
         Me.TrainersBindingNavigator.BindingSource = Me.TrainersBindingSource
         Me.TrainersBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.TrainersBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
+        Me.TrainersBindingNavigator.DeleteItem = Nothing
         Me.TrainersBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.BindingNavigatorPositionItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorDeleteItem, Me.btnFilterEntries, Me.btnRemoveFilter})
         Me.TrainersBindingNavigator.Location = New System.Drawing.Point(0, 0)
         Me.TrainersBindingNavigator.MoveFirstItem = Me.BindingNavigatorMoveFirstItem

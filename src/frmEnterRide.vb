@@ -251,6 +251,9 @@ Public Class frmEnterRide
 
         If Len(Trim(sError)) > 0 Then
             eMess(sError)
+            ' btnOK closes the form with OK by default, so None keeps the form open for
+            ' correction instead of closing it with the ride unsaved.
+            Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
 

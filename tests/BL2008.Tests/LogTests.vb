@@ -1,0 +1,417 @@
+''' <summary>
+''' J5 to J8: the road, mountain, trainer and personal logs, each driven through its browse form:
+''' two entries added, one edited, one deleted from the grid and one from the entry form, a date
+''' filter set and removed, and the listing printed to frmPrintWrapper.
+''' </summary>
+Public Class LogTests
+
+    <Fact>
+    Public Sub RoadLogKeepsRidesEnteredInTheRideForm()
+        Dim start As frmStart = StartWithEveryOption()
+        Dim log As New frmBrowseRoad
+        log.Show()
+        Dim avg As String = Nothing, refused As New List(Of DialogResult)
+        Dim offered As Dictionary(Of String, String()) = Nothing, loaded As Dictionary(Of String, String) = Nothing
+        Dim listing As String = Nothing
+        Using d As New DialogDriver
+            ' The first ride fills every box; 30 miles in 1:30:00 is 20 an hour.
+            d.Answer("Enter a Road Ride", Sub(f)
+                                              Fill(f, #5/1/2024#, FirstRide)
+                                              avg = DirectCast(f, frmEnterRide).txtAvgSp.Text
+                                              DirectCast(f, frmEnterRide).btnOK.PerformClick()
+                                          End Sub)
+            log.btnAdd.PerformClick()
+            Assert.Equal("20.00", avg)
+            Assert.Equal(Key("tblLogRoad", #5/1/2024#), CurrentKey(log.DataGridView1.CurrentRow))
+
+            ' The second is refused with no time, then with no distance; its pick lists offer the
+            ' first ride's words.
+            d.Answer("Enter a Road Ride", Sub(f)
+                                              Dim r As frmEnterRide = DirectCast(f, frmEnterRide)
+                                              offered = PickLists.ToDictionary(Function(s) s, Function(s) DirectCast(Find(r, s), ComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
+                                              r.txtDistance.Text = "24"
+                                              r.btnOK.PerformClick()
+                                              refused.Add(r.DialogResult)
+                                              r.txtDistance.Text = ""
+                                              r.txtHH.Text = "1"
+                                              r.btnOK.PerformClick()
+                                              refused.Add(r.DialogResult)
+                                              Fill(r, #5/8/2024#, New Dictionary(Of String, String) From {{"txtDistance", "24"}, {"txtMM", "30"}, {"cmbPurpose", "Training"}})
+                                              r.btnOK.PerformClick()
+                                          End Sub).Answer("Problem", DialogResult.OK).Answer("Problem", DialogResult.OK)
+            log.btnAdd.PerformClick()
+            Assert.Equal(New DialogResult() {DialogResult.None, DialogResult.None}, refused.ToArray())
+            For Each s As String In PickLists
+                Assert.Contains(FirstRide(s), offered(s))
+            Next
+            Assert.Equal(16.0, Sql("SELECT AvgSpeed FROM tblLogRoad WHERE RideDate = '2024-05-08 00:00:00'"))
+            Assert.Equal(Key("tblLogRoad", #5/8/2024#), CurrentKey(log.DataGridView1.CurrentRow))
+
+            ' Edit shows every field of the first ride; a new distance gives a new speed.
+            SelectRow(log.DataGridView1, Key("tblLogRoad", #5/1/2024#))
+            d.Answer("Enter a Road Ride", Sub(f)
+                                              loaded = Read(f, FirstRide.Keys)
+                                              Fill(f, #5/2/2024#, New Dictionary(Of String, String) From {{"txtDistance", "33"}})
+                                              DirectCast(f, frmEnterRide).btnOK.PerformClick()
+                                          End Sub)
+            log.btnEdit.PerformClick()
+            Assert.Equal(FirstRide, loaded)
+            Assert.Equal(22.0, Sql("SELECT AvgSpeed FROM tblLogRoad WHERE RideDate = '2024-05-02 00:00:00' AND Distance = 33 AND Notes = ?", FirstRide("txtNotes")))
+
+            ' Filtered to the second week, then not; the listing holds both rides.
+            FilterDates(d, #5/5/2024#, #5/31/2024#)
+            log.btnFilterEntries.PerformClick()
+            Assert.Equal(1, log.DataGridView1.RowCount)
+            log.btnRemoveFilter.PerformClick()
+            Assert.Equal(2, log.DataGridView1.RowCount)
+            d.Answer("Print Wrapper", Sub(f)
+                                          listing = DirectCast(f, frmPrintWrapper).txtDisplayPage.Text
+                                          DirectCast(f, frmPrintWrapper).btnExit.PerformClick()
+                                      End Sub)
+            log.btnPrint.PerformClick()
+            Assert.Contains("   33.00  01:30:00   22.00  Training", listing)
+            Assert.Contains("   24.00  01:30:00   16.00  Training", listing)
+
+            ' The second ride goes from the grid's navigator, the first from its entry form.
+            SelectRow(log.DataGridView1, Key("tblLogRoad", #5/8/2024#))
+            d.Answer("Confirm", DialogResult.Yes)
+            log.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(1L, Sql("SELECT COUNT(*) FROM tblLogRoad WHERE RideDate = '2024-05-02 00:00:00'"))
+            Assert.Equal(1, log.DataGridView1.RowCount)
+            d.Answer("Enter a Road Ride", Sub(f) DirectCast(f, frmEnterRide).btnDelete.PerformClick()).Answer("Confirm", DialogResult.Yes)
+            log.btnEdit.PerformClick()
+            Assert.Equal(0L, Sql("SELECT COUNT(*) FROM tblLogRoad"))
+            Assert.Equal(0, log.DataGridView1.RowCount)
+            Assert.Equal(0, d.Pending)
+        End Using
+        log.Close()
+        start.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The entry form itself is the road log's (above); this drives the mountain browse form's own
+    ''' code, with two road rides holding the same keys as the mountain rides.
+    ''' </summary>
+    <Fact>
+    Public Sub MountainLogKeepsItsRidesApartFromTheRoadLog()
+        Dim start As frmStart = StartWithEveryOption()
+        For i As Integer = 1 To 2
+            Sql("INSERT INTO tblLogRoad (RideDate, Distance, RideTime, AvgSpeed) VALUES ('2024-04-01 00:00:00', 10, '00:30:00', 20)")
+        Next
+        start.EnterARideToolStripMenuItem1.PerformClick()
+        Dim log As frmBrowseMountain = Application.OpenForms.OfType(Of frmBrowseMountain).Single()
+        Dim loaded As Dictionary(Of String, String) = Nothing, listing As String = Nothing
+        Using d As New DialogDriver
+            d.Answer("Enter a Mountain Bike Ride", Sub(f)
+                                                       Fill(f, #6/1/2024#, FirstRide)
+                                                       DirectCast(f, frmEnterRide).btnOK.PerformClick()
+                                                   End Sub)
+            log.btnAdd.PerformClick()
+            d.Answer("Enter a Mountain Bike Ride", Sub(f)
+                                                       Fill(f, #6/8/2024#, New Dictionary(Of String, String) From {{"txtDistance", "12"}, {"txtHH", "1"}})
+                                                       DirectCast(f, frmEnterRide).btnOK.PerformClick()
+                                                   End Sub)
+            log.btnAdd.PerformClick()
+            Assert.Equal(2, log.DataGridView1.RowCount)
+            Assert.Equal(Key("tblLogMountain", #6/8/2024#), CurrentKey(log.DataGridView1.CurrentRow))
+
+            SelectRow(log.DataGridView1, Key("tblLogMountain", #6/1/2024#))
+            d.Answer("Enter a Mountain Bike Ride", Sub(f)
+                                                       loaded = Read(f, FirstRide.Keys)
+                                                       Fill(f, #6/2/2024#, New Dictionary(Of String, String) From {{"txtDistance", "36"}})
+                                                       DirectCast(f, frmEnterRide).btnOK.PerformClick()
+                                                   End Sub)
+            log.btnEdit.PerformClick()
+            Assert.Equal(FirstRide, loaded)
+            Assert.Equal(24.0, Sql("SELECT AvgSpeed FROM tblLogMountain WHERE RideDate = '2024-06-02 00:00:00' AND Notes = ?", FirstRide("txtNotes")))
+
+            FilterDates(d, #6/5/2024#, #6/30/2024#)
+            log.btnFilterEntries.PerformClick()
+            Assert.Equal(1, log.DataGridView1.RowCount)
+            log.btnRemoveFilter.PerformClick()
+            Assert.Equal(2, log.DataGridView1.RowCount)
+            d.Answer("Print Wrapper", Sub(f)
+                                          listing = DirectCast(f, frmPrintWrapper).txtDisplayPage.Text
+                                          DirectCast(f, frmPrintWrapper).btnExit.PerformClick()
+                                      End Sub)
+            log.btnPrint.PerformClick()
+            Assert.Contains("   36.00  01:30:00   24.00  Training", listing)
+            Assert.Contains("   12.00  01:00:00   12.00  ", listing)
+
+            SelectRow(log.DataGridView1, Key("tblLogMountain", #6/8/2024#))
+            d.Answer("Confirm", DialogResult.Yes)
+            log.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(1L, Sql("SELECT COUNT(*) FROM tblLogMountain WHERE RideDate = '2024-06-02 00:00:00'"))
+            Assert.Equal(1, log.DataGridView1.RowCount)
+            d.Answer("Enter a Mountain Bike Ride", Sub(f) DirectCast(f, frmEnterRide).btnDelete.PerformClick()).Answer("Confirm", DialogResult.Yes)
+            log.btnEdit.PerformClick()
+            Assert.Equal(0L, Sql("SELECT COUNT(*) FROM tblLogMountain"))
+            Assert.Equal(0, log.DataGridView1.RowCount)
+            Assert.Equal(2L, Sql("SELECT COUNT(*) FROM tblLogRoad"))
+            Assert.Equal(0, d.Pending)
+        End Using
+        log.Close()
+        start.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TrainerLogKeepsSessions()
+        Dim start As frmStart = StartWithEveryOption()
+        Dim log As New frmBrowseTrainer
+        log.Show()
+        Dim first As New Dictionary(Of String, String) From {
+            {"txtDistance", "15"}, {"txtHH", "0"}, {"txtMM", "45"}, {"txtSS", "0"}, {"cmbPurpose", "Recovery"},
+            {"cmbHealth", "Good"}, {"cmbEffort", "Easy"}, {"txtHRAvg", "120"}, {"txtHRMax", "150"},
+            {"txtHR90", "5"}, {"txtHR80", "20"}, {"txtHRlt80", "75"}, {"txtCalories", "450"}, {"txtNotes", "Rollers"}}
+        Dim avg As String = Nothing, refused As DialogResult, offered As String() = Nothing
+        Dim loaded As Dictionary(Of String, String) = Nothing, listing As String = Nothing
+        Using d As New DialogDriver
+            d.Answer("Add/Edit Trainer Session", Sub(f)
+                                                     Fill(f, #3/1/2024#, first)
+                                                     avg = DirectCast(f, frmEnterTrainer).txtAvgSp.Text
+                                                     DirectCast(f, frmEnterTrainer).btnOK.PerformClick()
+                                                 End Sub)
+            log.btnAdd.PerformClick()
+            Assert.Equal("20.00", avg)
+            Assert.Equal(Key("trainers", #3/1/2024#), CurrentKey(log.dgBrowse.CurrentRow))
+
+            ' Refused with no time; the pick lists offer the first session's words.
+            d.Answer("Add/Edit Trainer Session", Sub(f)
+                                                     Dim t As frmEnterTrainer = DirectCast(f, frmEnterTrainer)
+                                                     offered = {t.cmbPurpose, t.cmbHealth, t.cmbEffort}.SelectMany(Function(c) c.Items.Cast(Of Object)).Select(Function(o) o.ToString()).ToArray()
+                                                     t.txtDistance.Text = "10"
+                                                     t.btnOK.PerformClick()
+                                                     refused = t.DialogResult
+                                                     Fill(t, #3/8/2024#, New Dictionary(Of String, String) From {{"txtMM", "30"}, {"cmbPurpose", "Recovery"}})
+                                                     t.btnOK.PerformClick()
+                                                 End Sub).Answer("Problem", DialogResult.OK)
+            log.btnAdd.PerformClick()
+            Assert.Equal(DialogResult.None, refused)
+            Assert.Equal({"Recovery", "Good", "Easy"}, {"Recovery", "Good", "Easy"}.Intersect(offered))
+            Assert.Equal(20.0, Sql("SELECT AvgSpeed FROM trainers WHERE RideDate = '2024-03-08 00:00:00'"))
+
+            SelectRow(log.dgBrowse, Key("trainers", #3/1/2024#))
+            d.Answer("Add/Edit Trainer Session", Sub(f)
+                                                     loaded = Read(f, first.Keys)
+                                                     Fill(f, #3/2/2024#, New Dictionary(Of String, String) From {{"txtDistance", "18"}})
+                                                     DirectCast(f, frmEnterTrainer).btnOK.PerformClick()
+                                                 End Sub)
+            log.btnEdit.PerformClick()
+            Assert.Equal(first, loaded)
+            Assert.Equal(24.0, Sql("SELECT AvgSpeed FROM trainers WHERE RideDate = '2024-03-02 00:00:00' AND Comments = 'Rollers'"))
+
+            FilterDates(d, #3/5/2024#, #3/31/2024#)
+            log.btnFilterEntries.PerformClick()
+            Assert.Equal(1, log.dgBrowse.RowCount)
+            log.btnRemoveFilter.PerformClick()
+            Assert.Equal(2, log.dgBrowse.RowCount)
+            d.Answer("Print Wrapper", Sub(f)
+                                          listing = DirectCast(f, frmPrintWrapper).txtDisplayPage.Text
+                                          DirectCast(f, frmPrintWrapper).btnExit.PerformClick()
+                                      End Sub)
+            log.btnPrint.PerformClick()
+            Assert.Contains("   18.00  00:45:00   24.00  Recovery", listing)
+            Assert.Contains("   10.00  00:30:00   20.00  Recovery", listing)
+
+            SelectRow(log.dgBrowse, Key("trainers", #3/8/2024#))
+            d.Answer("Confirm", DialogResult.Yes)
+            log.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(1L, Sql("SELECT COUNT(*) FROM trainers WHERE RideDate = '2024-03-02 00:00:00'"))
+            Assert.Equal(1, log.dgBrowse.RowCount)
+            d.Answer("Add/Edit Trainer Session", Sub(f) DirectCast(f, frmEnterTrainer).btnDelete.PerformClick()).Answer("Confirm", DialogResult.Yes)
+            log.btnEdit.PerformClick()
+            Assert.Equal(0L, Sql("SELECT COUNT(*) FROM trainers"))
+            Assert.Equal(0, log.dgBrowse.RowCount)
+            Assert.Equal(0, d.Pending)
+        End Using
+        log.Close()
+        start.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PersonalLogKeepsEntries()
+        Dim start As frmStart = StartWithEveryOption()
+        Dim log As New frmBrowsePersonal
+        log.Show()
+        Dim first As New Dictionary(Of String, String) From {{"txtWeight", "172.5"}, {"txtRestPulse", "58"}, {"txtBP", "120/80"}}
+        Dim addButtons As String = Nothing, editButtons As String = Nothing
+        Dim loaded As Dictionary(Of String, String) = Nothing, listing As String = Nothing
+        Using d As New DialogDriver
+            d.Answer("Enter Personal Information", Sub(f)
+                                                       addButtons = Layout(f)
+                                                       Fill(f, #2/1/2024#, first)
+                                                       DirectCast(f, frmEnterPersonal).btnOK.PerformClick()
+                                                   End Sub)
+            log.btnAdd.PerformClick()
+            d.Answer("Enter Personal Information", Sub(f)
+                                                       Fill(f, #2/8/2024#, New Dictionary(Of String, String) From {{"txtWeight", "170"}, {"txtRestPulse", "56"}, {"txtBP", "118/76"}})
+                                                       DirectCast(f, frmEnterPersonal).btnOK.PerformClick()
+                                                   End Sub)
+            log.btnAdd.PerformClick()
+            Assert.Equal(Key("personal", #2/8/2024#), CurrentKey(log.DataGridView1.CurrentRow))
+
+            SelectRow(log.DataGridView1, Key("personal", #2/1/2024#))
+            d.Answer("Enter Personal Information", Sub(f)
+                                                       editButtons = Layout(f)
+                                                       loaded = Read(f, first.Keys)
+                                                       Fill(f, #2/2/2024#, New Dictionary(Of String, String) From {{"txtWeight", "171"}})
+                                                       DirectCast(f, frmEnterPersonal).btnOK.PerformClick()
+                                                   End Sub)
+            log.btnEdit.PerformClick()
+            Assert.Equal(first, loaded)
+            Assert.Equal(171.0, Sql("SELECT Weight FROM personal WHERE EnterDate = '2024-02-02 00:00:00' AND BloodPressure = '120/80'"))
+            ' clsPlaceButtons spreads OK and Cancel (and Delete when editing) evenly along y 219.
+            Assert.Equal("btnOK 219, btnCancel 219; gaps even", addButtons)
+            Assert.Equal("btnOK 219, btnCancel 219, btnDelete 219; gaps even", editButtons)
+
+            FilterDates(d, #2/5/2024#, #2/29/2024#)
+            log.btnFilterEntries.PerformClick()
+            Assert.Equal(1, log.DataGridView1.RowCount)
+            log.btnRemoveFilter.PerformClick()
+            Assert.Equal(2, log.DataGridView1.RowCount)
+            d.Answer("Print Wrapper", Sub(f)
+                                          listing = DirectCast(f, frmPrintWrapper).txtDisplayPage.Text
+                                          DirectCast(f, frmPrintWrapper).btnExit.PerformClick()
+                                      End Sub)
+            log.btnPrint.PerformClick()
+            Assert.Contains("171.00     58   120/80", listing)
+            Assert.Contains("170.00     56   118/76", listing)
+
+            SelectRow(log.DataGridView1, Key("personal", #2/8/2024#))
+            d.Answer("Confirm", DialogResult.Yes)
+            log.BindingNavigatorDeleteItem.PerformClick()
+            Assert.Equal(1L, Sql("SELECT COUNT(*) FROM personal WHERE EnterDate = '2024-02-02 00:00:00'"))
+            Assert.Equal(1, log.DataGridView1.RowCount)
+            d.Answer("Enter Personal Information", Sub(f) DirectCast(f, frmEnterPersonal).btnDelete.PerformClick()).Answer("Confirm", DialogResult.Yes)
+            log.btnEdit.PerformClick()
+            Assert.Equal(0L, Sql("SELECT COUNT(*) FROM personal"))
+            Assert.Equal(0, log.DataGridView1.RowCount)
+            Assert.Equal(0, d.Pending)
+        End Using
+        log.Close()
+        start.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The visible buttons left to right with their tops, and whether the space before, between
+    ''' and after them is the same (to the pixel the division leaves over).
+    ''' </summary>
+    Private Function Layout(ByVal f As Form) As String
+        Dim btns = f.Controls.OfType(Of Button).Where(Function(b) b.Visible).OrderBy(Function(b) b.Left).ToList()
+        Dim gaps As New List(Of Integer) From {btns(0).Left}
+        For i As Integer = 1 To btns.Count - 1
+            gaps.Add(btns(i).Left - btns(i - 1).Right)
+        Next
+        gaps.Add(f.ClientSize.Width - btns.Last().Right)
+        Dim bEven As Boolean = gaps.Max() - gaps.Min() <= btns.Count
+        Return String.Join(", ", btns.Select(Function(b) b.Name & " " & b.Top)) & "; gaps " & If(bEven, "even", "uneven: " & String.Join(" ", gaps))
+    End Function
+
+End Class
+
+''' <summary>
+''' What the log tests share: a started program whose options show every group of boxes, and
+''' ways to fill and read an entry form by the names of its boxes.
+''' </summary>
+Friend Module LogSupport
+
+    ''' <summary>
+    ''' A ride with every box of frmEnterRide filled, as the edit form shows it again.
+    ''' </summary>
+    Friend ReadOnly FirstRide As New Dictionary(Of String, String) From {
+        {"txtDistance", "30"}, {"txtHH", "1"}, {"txtMM", "30"}, {"txtSS", "0"},
+        {"cmbPurpose", "Training"}, {"txtTemp", "68"}, {"cmbWind", "Calm"}, {"cmbWeather", "Sunny"},
+        {"cmbHealth", "Good"}, {"cmbEffort", "Hard"}, {"txtWeight", "165"}, {"txtRHR", "52"},
+        {"cmbTerrain", "Hilly"}, {"txtClimbing", "1200"}, {"txtDescend", "1100"}, {"txtAltitude", "800"},
+        {"txtPowerAvg", "180"}, {"txtPowerMax", "600"}, {"txtCadenceAvg", "88"}, {"txtCadenceMax", "120"},
+        {"txtHRAvg", "140"}, {"txtHRMax", "175"}, {"txtHR90", "10"}, {"txtHR80", "30"}, {"txtHRlt80", "60"},
+        {"cmbBike", "Trek"}, {"txtCalories", "900"}, {"txtRoute", "Lake loop"}, {"txtNotes", "Windy coming back"}}
+
+    ''' <summary>
+    ''' The ride entry form's pick lists, filled from earlier rides.
+    ''' </summary>
+    Friend ReadOnly PickLists As String() = {"cmbPurpose", "cmbWind", "cmbWeather", "cmbHealth", "cmbEffort", "cmbTerrain", "cmbBike"}
+
+    ''' <summary>
+    ''' A fresh database set up through Bike Log Options with every choice ticked, and the main
+    ''' window shown, so frmStart.cOptions holds them.
+    ''' </summary>
+    Friend Function StartWithEveryOption() As frmStart
+        NewDatabase()
+        Dim frm As frmStart = StartForm()
+        Using d As New DialogDriver
+            d.Answer("Set up required", DialogResult.OK)
+            d.Answer("Select Bike Log Options", Sub(f)
+                                                   Dim o As frmOptions = DirectCast(f, frmOptions)
+                                                   For Each cb As CheckBox In {o.cbWeather, o.cbPersonal, o.cbTerrain, o.cbPower, o.cbCadence, o.cbHR, o.cbBike, o.cbCalories, o.cbRoute, o.cbNotes}
+                                                       cb.Checked = True
+                                                   Next
+                                                   o.btnSave.PerformClick()
+                                               End Sub)
+            frm.Show()
+        End Using
+        Return frm
+    End Function
+
+    Friend Function Find(ByVal f As Form, ByVal sName As String) As Control
+        Return f.Controls.Find(sName, True).Single()
+    End Function
+
+    ''' <summary>
+    ''' Sets the entry form's date and types the given boxes, then tabs into the average speed box
+    ''' (where the form has one), which works the speed out.
+    ''' </summary>
+    Friend Sub Fill(ByVal f As Form, ByVal day As Date, ByVal values As IDictionary(Of String, String))
+        DirectCast(Find(f, "dtDate"), DateTimePicker).Value = day
+        For Each kv As KeyValuePair(Of String, String) In values
+            Find(f, kv.Key).Text = kv.Value
+        Next
+        Dim avg() As Control = f.Controls.Find("txtAvgSp", True)
+        If avg.Length = 1 Then avg(0).Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The text of the named boxes, as the form shows them.
+    ''' </summary>
+    Friend Function Read(ByVal f As Form, ByVal names As IEnumerable(Of String)) As Dictionary(Of String, String)
+        Return names.ToDictionary(Function(s) s, Function(s) Find(f, s).Text)
+    End Function
+
+    ''' <summary>
+    ''' Answers frmSelect2Dates with the two dates.
+    ''' </summary>
+    Friend Sub FilterDates(ByVal d As DialogDriver, ByVal first As Date, ByVal last As Date)
+        d.Answer("Select Two Dates", Sub(f)
+                                         Dim s As frmSelect2Dates = DirectCast(f, frmSelect2Dates)
+                                         s.dpBeginDate.Value = first
+                                         s.dpEndDate.Value = last
+                                         s.btnOK.PerformClick()
+                                     End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' The key of the one entry of a log table on that day.
+    ''' </summary>
+    Friend Function Key(ByVal sTable As String, ByVal day As Date) As Long
+        Dim sDate As String = If(sTable = "personal", "EnterDate", "RideDate")
+        Return CLng(Sql("SELECT KeyOrder FROM " & sTable & " WHERE " & sDate & " = ?", day.ToString("yyyy-MM-dd HH:mm:ss")))
+    End Function
+
+    ''' <summary>
+    ''' Makes the grid row holding that key the current one, as a click on it does.
+    ''' </summary>
+    Friend Sub SelectRow(ByVal grid As DataGridView, ByVal lKey As Long)
+        For Each row As DataGridViewRow In grid.Rows
+            If CurrentKey(row) = lKey Then
+                grid.CurrentCell = row.Cells(0)
+                Return
+            End If
+        Next
+        Throw New ArgumentException("No row has key " & lKey)
+    End Sub
+
+    Friend Function CurrentKey(ByVal row As DataGridViewRow) As Long
+        Return CLng(row.Cells("KeyOrder").Value)
+    End Function
+
+End Module
