@@ -182,8 +182,9 @@ Public Class frmPrintWrapper
     End Function
 
     ''' <summary>
-    ''' Each Print call fires this once and HasMorePages is never set, so every call yields exactly
-    ''' one sheet; LineLimit draws only whole lines and text past the bottom margin is not printed.
+    ''' Each Print call prints one page of the listing. LineLimit draws only whole lines; when the
+    ''' page's lines do not all fit between the margins (a large font, a short or landscape sheet),
+    ''' the rest goes on to further sheets of the same job, so no line is lost.
     ''' </summary>
     Private Sub pDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pDocument.PrintPage
         Dim lineHeightInPixel As Integer
@@ -227,6 +228,10 @@ Public Class frmPrintWrapper
 
         e.Graphics.DrawString(t2p, _
                           printFont, Brushes.Black, printRectangle, strFormat)
+
+        ' What did not fit is kept for the next sheet; btnPrint_Click sets t2p anew for each page.
+        t2p = t2p.Substring(charsFittedOnPage)
+        e.HasMorePages = charsFittedOnPage > 0 AndAlso t2p.Trim().Length > 0
 
     End Sub
 
