@@ -50,9 +50,10 @@ Public Class frmBrowseRoutes
 
     Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         If dgvRoutes.CurrentRow Is Nothing Then Exit Sub
-        ' Removing the bound grid row marks its data row deleted, and Update then sends that
-        ' delete to the database.
-        dgvRoutes.Rows.Remove(dgvRoutes.CurrentRow)
+        ' The route's data row is marked deleted, and Update then sends that delete to the
+        ' database. (Removing the grid row does the same on .NET, but Mono's grid only drops the
+        ' row from view and leaves the data row as it was.)
+        DirectCast(dgvRoutes.CurrentRow.DataBoundItem, DataRowView).Row.Delete()
 
         Me.TblRoutesTableAdapter.Update(Me.RoutesDataSet.tblRoutes)
     End Sub

@@ -10,7 +10,7 @@ Public Class frmRoutes
     ''' </summary>
     Public bNewEntry As Boolean = False
     Public OldDate As Date
-    Public OldMiles As Long
+    Public OldMiles As Double
     Public OldRoute As String
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click

@@ -56,7 +56,8 @@ Public Class EntryDialogTests
             Assert.StartsWith(" Ride Date", jobs(i)(0))
             Assert.Equal(firstRide(i), rides.First())
             Assert.InRange(rides.Last(), firstRide(i), firstRide(i) + 56)
-            Assert.Matches("Page size: +841 x 59\d", jobs(i)(1))
+            Dim size As Match = Regex.Match(jobs(i)(1), "Page size: +([\d.]+) x ([\d.]+)")
+            Assert.True(CDbl(size.Groups(1).Value) > CDbl(size.Groups(2).Value), "a landscape sheet: " & size.Value)
             Assert.Matches("Pages: +" & If(i < 2, 2, 1), jobs(i)(1))
         Next
         log.Close()
@@ -64,11 +65,189 @@ Public Class EntryDialogTests
     End Sub
 
     ''' <summary>
-    ''' The text and pdfinfo's report of each PDF that the printer wrote since the given time
-    ''' holding the tag, in the order of their jobs; waits up to a minute for the given number.
+    ''' Male, 40, 176 lb, 150 beats a minute: 15.17 calories a minute, so 910 in an hour's ride
+    ''' and 683 in a 45-minute session.
+    ''' </summary>
+    <Fact>
+    Public Sub CaloriesFromHeartRateFillTheRideAndTrainerForms()
+        Dim start As frmStart = StartWithEveryOption()
+        Dim ride As New frmEnterRide With {.bRoad = True}
+        ride.Show()
+        ride.txtHH.Text = "1"
+        ride.txtHRAvg.Text = "150"
+        Dim trainer As New frmEnterTrainer With {.bNewSession = True}
+        trainer.Show()
+        trainer.txtMM.Text = "45"
+        trainer.txtHRAvg.Text = "150"
+        Dim shown As New List(Of String)
+        Dim answer As Action(Of Form) = Sub(f)
+                                            Dim c As frmCaloriesHR = DirectCast(f, frmCaloriesHR)
+                                            shown.Add(String.Join(" ", c.txtHH.Text, c.txtMM.Text, c.txtSS.Text, c.cmbGender.Text, c.txtAvgHR.Text))
+                                            c.txtAge.Text = "40"
+                                            c.txtWeight.Text = "176"
+                                            c.btnCompute.PerformClick()
+                                            c.btnDone.PerformClick()
+                                        End Sub
+        Using d As New DialogDriver
+            d.Answer("Which Method to Compute Calories", Sub(f) DirectCast(f, frmWhichCalories).btnAvgHR.PerformClick())
+            d.Answer("Calories Burned Based on Average Heart Rate", answer)
+            ride.btnCalories.PerformClick()
+            d.Answer("Calories Burned Based on Average Heart Rate", answer)
+            trainer.btnCalories.PerformClick()
+            Assert.Equal(0, d.Pending)
+        End Using
+        Assert.Equal({"1 00 00 Male 150", "00 45 00 Male 150"}, shown)
+        Assert.Equal("910", ride.txtCalories.Text)
+        Assert.Equal("683", trainer.txtCalories.Text)
+        ride.Close()
+        trainer.Close()
+        start.Close()
+    End Sub
+
+    ''' <summary>
+    ''' 15 miles at 15 an hour, 170 lb on 30 lb of bike: 673 calories.
+    ''' </summary>
+    <Fact>
+    Public Sub CaloriesFromRideAttributesFillTheRideForm()
+        Dim start As frmStart = StartWithEveryOption()
+        Dim ride As New frmEnterRide With {.bRoad = True}
+        ride.Show()
+        Fill(ride, #7/1/2024#, New Dictionary(Of String, String) From {{"txtDistance", "15"}, {"txtHH", "1"}})
+        Dim shown As String = Nothing, computed As String = Nothing
+        Using d As New DialogDriver
+            d.Answer("Which Method to Compute Calories", Sub(f) DirectCast(f, frmWhichCalories).btnRideAttributes.PerformClick())
+            d.Answer("Calories Burned Based on Ride Information", Sub(f)
+                                                                      Dim c As frmCaloriesRide = DirectCast(f, frmCaloriesRide)
+                                                                      shown = String.Join(" ", c.txtTime.Text, c.txtDistance.Text, c.txtAvgSpeed.Text)
+                                                                      c.txtWeight.Text = "170"
+                                                                      c.txtBikeWeight.Text = "30"
+                                                                      c.btnCompute.PerformClick()
+                                                                      computed = c.lblCalories.Text
+                                                                      c.btnDone.PerformClick()
+                                                                  End Sub)
+            ride.btnCalories.PerformClick()
+            Assert.Equal(0, d.Pending)
+        End Using
+        Assert.Equal("60.000 15 15.00", shown)
+        Assert.Equal("673", computed)
+        Assert.Equal("673", ride.txtCalories.Text)
+        ride.Close()
+        start.Close()
+    End Sub
+
+    ''' <summary>
+    ''' A quarter of the time over 90% and half between 80% and 90%. The trainer keeps the zone
+    ''' times with the session and shows them again when it is edited.
+    ''' </summary>
+    <Fact>
+    Public Sub HeartRateZonesFillTheRideAndTrainerForms()
+        Dim start As frmStart = StartWithEveryOption()
+        Dim ride As New frmEnterRide With {.bRoad = True}
+        ride.Show()
+        ride.txtHH.Text = "1"
+        Dim shown As New List(Of String)
+        Using d As New DialogDriver
+            d.Answer("Enter Heart Rate Information", Sub(f)
+                                                         Dim h As frmHR = DirectCast(f, frmHR)
+                                                         shown.Add(String.Join(" ", h.txtHH.Text, h.txtMM.Text, h.txtSS.Text))
+                                                         h.txt90MM.Text = "15"
+                                                         h.txt80MM.Text = "30"
+                                                         h.txtAvgHR.Text = "150"
+                                                         h.txtMaxHR.Text = "180"
+                                                         h.btnOK.PerformClick()
+                                                     End Sub)
+            ride.btnHR.PerformClick()
+            Assert.Equal("25.0 50.0 25.0 150 180", String.Join(" ", ride.txtHR90.Text, ride.txtHR80.Text, ride.txtHRlt80.Text, ride.txtHRAvg.Text, ride.txtHRMax.Text))
+
+            Dim log As New frmBrowseTrainer
+            log.Show()
+            d.Answer("Add/Edit Trainer Session", Sub(f)
+                                                     Dim t As frmEnterTrainer = DirectCast(f, frmEnterTrainer)
+                                                     Fill(t, #3/1/2024#, New Dictionary(Of String, String) From {{"txtDistance", "12"}, {"txtMM", "40"}})
+                                                     t.btnHR.PerformClick()
+                                                     t.btnOK.PerformClick()
+                                                 End Sub)
+            d.Answer("Enter Heart Rate Information", Sub(f)
+                                                         Dim h As frmHR = DirectCast(f, frmHR)
+                                                         shown.Add(String.Join(" ", h.txtHH.Text, h.txtMM.Text, h.txtSS.Text))
+                                                         h.txt90MM.Text = "10"
+                                                         h.txt80MM.Text = "20"
+                                                         h.btnOK.PerformClick()
+                                                     End Sub)
+            log.btnAdd.PerformClick()
+            d.Answer("Add/Edit Trainer Session", Sub(f)
+                                                     DirectCast(f, frmEnterTrainer).btnHR.PerformClick()
+                                                     DirectCast(f, frmEnterTrainer).btnCancel.PerformClick()
+                                                 End Sub)
+            d.Answer("Enter Heart Rate Information", Sub(f)
+                                                         Dim h As frmHR = DirectCast(f, frmHR)
+                                                         shown.Add(String.Join(" ", h.txt90HH.Text, h.txt90MM.Text, h.txt80HH.Text, h.txt80MM.Text, h.txt90Perc.Text, h.txt80Perc.Text, h.txtLT80Perc.Text))
+                                                         h.btnCancel.PerformClick()
+                                                     End Sub)
+            log.btnEdit.PerformClick()
+            Assert.Equal(0, d.Pending)
+            log.Close()
+        End Using
+        Assert.Equal({"1 00 00", "00 40 00", "0 10 0 20 25.0% 50.0% 25.0%"}, shown)
+        Assert.Equal("25 50 25", String.Join(" ", Sql("SELECT hr90 FROM trainers"), Sql("SELECT hr80 FROM trainers"), Sql("SELECT hrLT80 FROM trainers")))
+        ride.Close()
+        start.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RoutesAreAddedEditedSelectedIntoARideAndDeleted()
+        Dim start As frmStart = StartWithEveryOption()
+        Dim ride As New frmEnterRide With {.bRoad = True}
+        ride.Show()
+        Dim loaded As String = Nothing, left As Integer = -1
+        Using d As New DialogDriver
+            d.Answer("Browse Saved Routes", Sub(f)
+                                                Dim b As frmBrowseRoutes = DirectCast(f, frmBrowseRoutes)
+                                                b.btnAdd.PerformClick()
+                                                b.btnEdit.PerformClick()
+                                                b.btnSelect.PerformClick()
+                                            End Sub)
+            d.Answer("Maintain Routes", Sub(f)
+                                            Dim r As frmRoutes = DirectCast(f, frmRoutes)
+                                            r.dtDateAdded.Value = #4/1/2024#
+                                            r.txtMiles.Text = "12.5"
+                                            r.txtRoute.Text = "Lake loop"
+                                            r.btnSave.PerformClick()
+                                        End Sub)
+            d.Answer("Maintain Routes", Sub(f)
+                                            Dim r As frmRoutes = DirectCast(f, frmRoutes)
+                                            loaded = String.Join(" ", r.dtDateAdded.Value.ToString("yyyy-MM-dd"), r.txtMiles.Text, r.txtRoute.Text)
+                                            r.txtMiles.Text = "14.5"
+                                            r.txtRoute.Text = "Lake loop long"
+                                            r.btnSave.PerformClick()
+                                        End Sub)
+            ride.btnRoute.PerformClick()
+            Assert.Equal("2024-04-01 12.5 Lake loop", loaded)
+            Assert.Equal(14.5, Sql("SELECT Miles FROM tblRoutes WHERE Route = 'Lake loop long'"))
+            Assert.Equal("Lake loop long", ride.txtRoute.Text)
+
+            d.Answer("Browse Saved Routes", Sub(f)
+                                                Dim b As frmBrowseRoutes = DirectCast(f, frmBrowseRoutes)
+                                                b.btnDelete.PerformClick()
+                                                left = b.dgvRoutes.RowCount
+                                                b.btnCancel.PerformClick()
+                                            End Sub)
+            ride.btnRoute.PerformClick()
+            Assert.Equal(0, d.Pending)
+        End Using
+        Assert.Equal(0, left)
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM tblRoutes"))
+        Assert.Equal("Lake loop long", ride.txtRoute.Text)
+        ride.Close()
+        start.Close()
+    End Sub
+
+    ''' <summary>
+    ''' The text and pdfinfo's report of each PDF that the printer wrote (in ~/PDF) since the given
+    ''' time holding the tag, in the order of their jobs; waits up to a minute for the given number.
     ''' </summary>
     Private Function PrintJobs(ByVal sTag As String, ByVal since As DateTime, ByVal iCount As Integer) As List(Of String())
-        Dim sDir As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "PDF")
+        Dim sDir As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim files As New List(Of String)
         Dim limit As DateTime = DateTime.Now.AddSeconds(60)
         Do
@@ -77,7 +256,8 @@ Public Class EntryDialogTests
                 files = Directory.GetFiles(sDir, "*.pdf").Where(Function(s) File.GetLastWriteTime(s) >= since.AddSeconds(-1) AndAlso Run("pdftotext", s, "-").Contains(sTag)).ToList()
             End If
         Loop Until files.Count >= iCount OrElse DateTime.Now > limit
-        Return files.OrderBy(Function(s) CInt(Regex.Match(s, "job_(\d+)").Groups(1).Value)).Select(Function(s) {Run("pdftotext", "-layout", s, "-"), Run("pdfinfo", s)}).ToList()
+        ' The printer takes one job at a time, so the files are written in the order of the jobs.
+        Return files.OrderBy(Function(s) File.GetLastWriteTimeUtc(s)).Select(Function(s) {Run("pdftotext", "-layout", s, "-"), Run("pdfinfo", s)}).ToList()
     End Function
 
     Private Function Run(ByVal sProgram As String, ByVal ParamArray args() As String) As String

@@ -74,25 +74,53 @@ Friend Class DialogDriver
 
     ' The forms already acted on, so that a later step does not take one that is still closing.
     Private setDone As New HashSet(Of Form)
+    ' The first step that failed: its action threw, or a dialog stayed open 15 s with nothing done.
+    Private exFailed As Exception
+    Private dtProgress As DateTime = DateTime.Now
 
     ''' <summary>
     ''' The action runs from the message loop, not inside the tick: Mono's timer does not tick
     ''' again until its handler returns, so a dialog that the action opens could not be answered.
+    ''' Once a step has failed, every open dialog is cancelled, so the test ends and Dispose
+    ''' reports the failure instead of the test waiting for ever.
     ''' </summary>
     Private Sub tmr_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles tmr.Tick
-        If qSteps.Count = 0 Then Return
-        Dim stp = qSteps.Peek()
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f.Modal AndAlso f.Visible AndAlso f.Text.StartsWith(stp.Key) AndAlso setDone.Add(f) Then
-                qSteps.Dequeue()
-                f.BeginInvoke(stp.Value, f)
-                Return
-            End If
-        Next
+        Dim dialogs = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+        If exFailed IsNot Nothing Then
+            For Each f As Form In dialogs
+                f.DialogResult = DialogResult.Cancel
+            Next
+            Return
+        End If
+        If qSteps.Count > 0 Then
+            Dim stp = qSteps.Peek()
+            For Each f As Form In dialogs
+                If f.Text.StartsWith(stp.Key) AndAlso setDone.Add(f) Then
+                    qSteps.Dequeue()
+                    dtProgress = DateTime.Now
+                    f.BeginInvoke(New Action(Sub() Act(stp, f)))
+                    Return
+                End If
+            Next
+        End If
+        If dialogs.Count > 0 AndAlso DateTime.Now - dtProgress > TimeSpan.FromSeconds(15) Then
+            exFailed = New InvalidOperationException("No step answered """ & dialogs.Last().Text & """" &
+                If(qSteps.Count > 0, "; the next step waits for """ & qSteps.Peek().Key & """", ""))
+        End If
+    End Sub
+
+    Private Sub Act(ByVal stp As KeyValuePair(Of String, Action(Of Form)), ByVal f As Form)
+        Try
+            stp.Value.Invoke(f)
+        Catch ex As Exception
+            If exFailed Is Nothing Then exFailed = New InvalidOperationException("Answering """ & stp.Key & """ threw: " & ex.Message, ex)
+        End Try
+        dtProgress = DateTime.Now
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         tmr.Stop()
         tmr.Dispose()
+        If exFailed IsNot Nothing Then Throw exFailed
     End Sub
 End Class
