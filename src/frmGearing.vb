@@ -402,7 +402,7 @@ Public Class frmGearing
         ' Abs times -100 means the step is never shown as positive, whatever the order of the two
         ' inputs. For example, 39 and 53 give 39/53 = 0.736, which shows as -26.4. TriState.True
         ' keeps the leading zero, so a small step shows as -0.5 rather than -.5.
-        myDiff = FormatNumber(Math.Abs(1 - myRatio) * -100, 1, , TriState.True)
+        myDiff = FormatNumber(Math.Abs(1 - myRatio) * -100, 1, TriState.True)
         Return myDiff
     End Function
 
