@@ -4,6 +4,11 @@ Public Class frmHeatIndex
         '----------------------------------------------
         'perform a few checks
 
+        If Not IsNumeric(txtTemp.Text) Or Not IsNumeric(txtHum.Text) Then
+            eMess("Please enter the temperature and the relative humidity")
+            Exit Sub
+        End If
+
         If frmStart.cOptions.Imperial Then
             If txtTemp.Text < 80 Then eMess("Answer may not be valid with tempuratures less than 80 degrees farenheit")
         Else
@@ -25,9 +30,13 @@ Public Class frmHeatIndex
         Dim T, R, HI As Double
         T = Convert.ToDouble(txtTemp.Text.ToString)
         R = Convert.ToDouble(txtHum.Text.ToString)
+        ' The formula works in degrees Fahrenheit, so a Celsius temperature is converted in and the
+        ' answer back out.
+        If Not frmStart.cOptions.Imperial Then T = T * 9 / 5 + 32
 
         ' R is a percentage, not a fraction. Example: T = 90, R = 50 gives HI ≈ 94.6.
         HI = c1 + c2 * T + c3 * R + c4 * T * R + c5 * T ^ 2 + c6 * R ^ 2 + c7 * T ^ 2 * R + c8 * T * R ^ 2 + c9 * T ^ 2 * R ^ 2
+        If Not frmStart.cOptions.Imperial Then HI = (HI - 32) * 5 / 9
         ' Shown rounded to one decimal place.
         lblHI.Text = FormatNumber(HI, 1)
     End Sub
