@@ -16,6 +16,17 @@ Public Class CalculatorTests
         Return frm
     End Function
 
+    ''' <summary>
+    ''' Clicks btn and answers OK to the one message it must show, captioned sCaption.
+    ''' </summary>
+    Private Shared Sub ClickAnswering(ByVal btn As Button, ByVal sCaption As String)
+        Using d As New DialogDriver
+            d.Answer(sCaption, DialogResult.OK)
+            btn.PerformClick()
+            Assert.Equal(0, d.Pending)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub RateTimeDistanceAnswersEachQuestion()
         Using frm As frmRTD = Open(Of frmRTD)()
@@ -42,11 +53,7 @@ Public Class CalculatorTests
             Assert.Equal("You will travel 22.50 miles.", frm.lblAnswer.Text)
 
             frm.txt1.Text = ""
-            Using d As New DialogDriver
-                d.Answer("Problem", DialogResult.OK)
-                frm.btnCompute.PerformClick()
-                Assert.Equal(0, d.Pending)
-            End Using
+            ClickAnswering(frm.btnCompute, "Problem")
         End Using
     End Sub
 
@@ -89,11 +96,7 @@ Public Class CalculatorTests
             Assert.Equal("-7.7", frm.lblCogDiff1.Text)
             Assert.Equal("-10.7", frm.lblCogDiff10.Text)
 
-            Using d As New DialogDriver
-                d.Answer("Success", DialogResult.OK)
-                frm.btnSave.PerformClick()
-                Assert.Equal(0, d.Pending)
-            End Using
+            ClickAnswering(frm.btnSave, "Success")
         End Using
         Assert.Equal(28L, Sql("SELECT Cog11 FROM tblBikes WHERE bike = ?", "Road"))
         Assert.Equal(30L, Sql("SELECT Chain3 FROM tblBikes WHERE bike = ?", "Road"))
@@ -107,11 +110,7 @@ Public Class CalculatorTests
 
             ' Saving under the same name overwrites the row and keeps one entry in the list.
             frm.txtCog11.Text = "32"
-            Using d As New DialogDriver
-                d.Answer("Success", DialogResult.OK)
-                frm.btnSave.PerformClick()
-                Assert.Equal(0, d.Pending)
-            End Using
+            ClickAnswering(frm.btnSave, "Success")
             Assert.Equal(1L, Sql("SELECT COUNT(*) FROM tblBikes"))
             Assert.Equal(32L, Sql("SELECT Cog11 FROM tblBikes WHERE bike = ?", "Road"))
             Assert.Equal(1, frm.cmbBike.Items.Count)
@@ -225,11 +224,7 @@ Public Class CalculatorTests
             Assert.Equal("114.2", frm.lblGI.Text)
 
             frm.txtRear.Text = ""
-            Using d As New DialogDriver
-                d.Answer("Problem", DialogResult.OK)
-                frm.btnCompute.PerformClick()
-                Assert.Equal(0, d.Pending)
-            End Using
+            ClickAnswering(frm.btnCompute, "Problem")
         End Using
         Using frm As frmComputeGearInches = Open(Of frmComputeGearInches)(False)
             frm.txtWheel.Text = "27"
@@ -277,11 +272,7 @@ Public Class CalculatorTests
     Public Sub CadenceInchesSpeedReportsASecondBlank()
         Using frm As frmCadenceInchesSpeed = Open(Of frmCadenceInchesSpeed)()
             frm.txtCadence.Text = "90"
-            Using d As New DialogDriver
-                d.Answer("Problem", DialogResult.OK)
-                frm.btnCompute.PerformClick()
-                Assert.Equal(0, d.Pending)
-            End Using
+            ClickAnswering(frm.btnCompute, "Problem")
             Assert.Equal("", frm.txtInches.Text)
             Assert.Equal("", frm.txtSpeed.Text)
         End Using
@@ -314,11 +305,7 @@ Public Class CalculatorTests
             Next
 
             frm.txt1.Text = "ten"
-            Using d As New DialogDriver
-                d.Answer("Error", DialogResult.OK)
-                frm.btnCompute.PerformClick()
-                Assert.Equal(0, d.Pending)
-            End Using
+            ClickAnswering(frm.btnCompute, "Error")
         End Using
     End Sub
 
@@ -335,19 +322,11 @@ Public Class CalculatorTests
             ' Below 80 F the answer is still given, with a warning.
             frm.txtTemp.Text = "70"
             frm.txtHum.Text = "50"
-            Using d As New DialogDriver
-                d.Answer("Problem", DialogResult.OK)
-                frm.btnCompute.PerformClick()
-                Assert.Equal(0, d.Pending)
-            End Using
+            ClickAnswering(frm.btnCompute, "Problem")
             Assert.Equal("76.9", frm.lblHI.Text)
 
             frm.txtHum.Text = ""
-            Using d As New DialogDriver
-                d.Answer("Problem", DialogResult.OK)
-                frm.btnCompute.PerformClick()
-                Assert.Equal(0, d.Pending)
-            End Using
+            ClickAnswering(frm.btnCompute, "Problem")
         End Using
         ' 35 C is 95 F, which at 50% feels like 105.2 F, or 40.7 C.
         Using frm As frmHeatIndex = Open(Of frmHeatIndex)(False)
