@@ -42,7 +42,8 @@ Public Class frmHRZoneCalculator
     End Sub
     Private Sub WhichZone()
         ' Radio CheckedChanged events reach here before any calculation has run. An empty first
-        ' label means Calculate has not run yet, so zones are left blank.
+        ' label means Calculate has not run yet, so zones are left blank. Each switch raises
+        ' CheckedChanged twice (old and new button), which recomputes twice with the same result.
         If Len(Trim(Me.lblMHR1.Text)) < 1 Then Return
         If Me.rbGeneral.Checked Then
             FillInZones(Me.lblMHR1.Text)
@@ -104,11 +105,27 @@ Public Class frmHRZoneCalculator
         Return True
     End Function
 
-    ''' <summary>
-    ''' Switching formula unchecks one button and checks another, and each raises CheckedChanged; only
-    ''' the newly checked one recomputes, so a missing manual maximum is reported once.
-    ''' </summary>
-    Private Sub rbFormula_CheckedChanged(ByVal eSender As System.Object, ByVal eArgs As System.EventArgs) Handles rbGeneral.CheckedChanged, rbLM.CheckedChanged, rbMiller.CheckedChanged, rbUSA.CheckedChanged, rbUK.CheckedChanged, rbManual.CheckedChanged
-        If DirectCast(eSender, RadioButton).Checked Then WhichZone()
+    Private Sub rbGeneral_CheckedChanged(ByVal eSender As System.Object, ByVal eArgs As System.EventArgs) Handles rbGeneral.CheckedChanged
+        Call WhichZone()
+    End Sub
+
+    Private Sub rbLM_CheckedChanged(ByVal eSender As System.Object, ByVal eArgs As System.EventArgs) Handles rbLM.CheckedChanged
+        Call WhichZone()
+    End Sub
+
+    Private Sub rbMiller_CheckedChanged(ByVal eSender As System.Object, ByVal eArgs As System.EventArgs) Handles rbMiller.CheckedChanged
+        Call WhichZone()
+    End Sub
+
+    Private Sub rbUSA_CheckedChanged(ByVal eSender As System.Object, ByVal eArgs As System.EventArgs) Handles rbUSA.CheckedChanged
+        Call WhichZone()
+    End Sub
+
+    Private Sub rbUK_CheckedChanged(ByVal eSender As System.Object, ByVal eArgs As System.EventArgs) Handles rbUK.CheckedChanged
+        Call WhichZone()
+    End Sub
+
+    Private Sub rbManual_CheckedChanged(ByVal eSender As System.Object, ByVal eArgs As System.EventArgs) Handles rbManual.CheckedChanged
+        Call WhichZone()
     End Sub
 End Class
