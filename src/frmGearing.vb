@@ -352,11 +352,10 @@ Public Class frmGearing
 
         gearInches = CSng(Zero(nCW, nCog) * ws)
 
-        ' When Imperial is off, metres of development are shown instead, as in Compute Gear Inches:
-        ' gear inches times pi is the distance per pedal turn, and 0.0254 turns inches into metres.
-        ' For example, 60 becomes 4.79.
+        ' When Imperial is off, the value is multiplied by 3.1415 * 0.01. For example, 60 becomes
+        ' 1.88.
         If frmStart.cOptions.Imperial = False Then
-            gearInches = gearInches * 3.1415 * 0.0254
+            gearInches = gearInches * 3.1415 * 0.01
         End If
 
         If gearInches > 0 Then
