@@ -33,60 +33,61 @@ Public Class frmBrowseMountain
 
 
         If options.Weather = False Then
-            ' Column lookup by name ignores case, so "wind" finds the column named Wind.
-            Me.DataGridView1.Columns("wind").Visible = False
-            Me.DataGridView1.Columns("weather").Visible = False
-            Me.DataGridView1.Columns("tempurature").Visible = False
+            ' Names are spelled as the designer's columns, case included, as Mono's lookup does
+            ' not ignore it.
+            Me.DataGridView1.Columns("Wind").Visible = False
+            Me.DataGridView1.Columns("Weather").Visible = False
+            Me.DataGridView1.Columns("Tempurature").Visible = False
         End If
 
         If options.Personal = False Then
-            Me.DataGridView1.Columns("health").Visible = False
-            Me.DataGridView1.Columns("weight").Visible = False
-            Me.DataGridView1.Columns("effort").Visible = False
-            Me.DataGridView1.Columns("restHr").Visible = False
+            Me.DataGridView1.Columns("Health").Visible = False
+            Me.DataGridView1.Columns("Weight").Visible = False
+            Me.DataGridView1.Columns("Effort").Visible = False
+            Me.DataGridView1.Columns("RestHr").Visible = False
         End If
 
         If options.Terrain = False Then
-            Me.DataGridView1.Columns("terrain").Visible = False
-            Me.DataGridView1.Columns("climb").Visible = False
-            Me.DataGridView1.Columns("descent").Visible = False
-            Me.DataGridView1.Columns("altitude").Visible = False
+            Me.DataGridView1.Columns("Terrain").Visible = False
+            Me.DataGridView1.Columns("Climb").Visible = False
+            Me.DataGridView1.Columns("Descent").Visible = False
+            Me.DataGridView1.Columns("Altitude").Visible = False
         End If
 
         If options.Power = False Then
-            Me.DataGridView1.Columns("powerAvg").Visible = False
-            Me.DataGridView1.Columns("powerMax").Visible = False
+            Me.DataGridView1.Columns("PowerAvg").Visible = False
+            Me.DataGridView1.Columns("PowerMax").Visible = False
         End If
 
         If options.Cadence = False Then
-            Me.DataGridView1.Columns("cadenceAvg").Visible = False
-            Me.DataGridView1.Columns("cadenceMax").Visible = False
+            Me.DataGridView1.Columns("CadenceAvg").Visible = False
+            Me.DataGridView1.Columns("CadenceMax").Visible = False
         End If
 
         If options.HeartRate = False Then
-            Me.DataGridView1.Columns("hrAvg").Visible = False
-            Me.DataGridView1.Columns("hrMax").Visible = False
-            Me.DataGridView1.Columns("hr90").Visible = False
-            Me.DataGridView1.Columns("hr80").Visible = False
+            Me.DataGridView1.Columns("HrAvg").Visible = False
+            Me.DataGridView1.Columns("HrMax").Visible = False
+            Me.DataGridView1.Columns("Hr90").Visible = False
+            Me.DataGridView1.Columns("Hr80").Visible = False
             ' The hr80Time and hr90Time columns are hidden by the designer whatever the options
             ' say.
-            Me.DataGridView1.Columns("hrLT80").Visible = False
+            Me.DataGridView1.Columns("HrLT80").Visible = False
         End If
 
         If options.Calories = False Then
-            Me.DataGridView1.Columns("calories").Visible = False
+            Me.DataGridView1.Columns("Calories").Visible = False
         End If
 
         If options.Bike = False Then
-            Me.DataGridView1.Columns("bike").Visible = False
+            Me.DataGridView1.Columns("Bike").Visible = False
         End If
 
         If options.Route = False Then
-            Me.DataGridView1.Columns("route").Visible = False
+            Me.DataGridView1.Columns("Route").Visible = False
         End If
 
         If options.Notes = False Then
-            Me.DataGridView1.Columns("notes").Visible = False
+            Me.DataGridView1.Columns("Notes").Visible = False
         End If
 
         'release memory

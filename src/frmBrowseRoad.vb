@@ -27,50 +27,51 @@ Public Class frmBrowseRoad
         Dim options As clsOptions
         options = frmStart.cOptions
         If Not options.Weather Then
-            ' Names must match a column Name from the designer, and the lookup ignores case. A
-            ' name that matches no column returns Nothing, and setting Visible on it throws.
-            Me.DataGridView1.Columns("wind").Visible = False
-            Me.DataGridView1.Columns("weather").Visible = False
-            Me.DataGridView1.Columns("tempurature").Visible = False
+            ' Names must match a column Name from the designer, case included, as Mono's lookup
+            ' does not ignore it. A name that matches no column returns Nothing, and setting
+            ' Visible on it throws.
+            Me.DataGridView1.Columns("Wind").Visible = False
+            Me.DataGridView1.Columns("Weather").Visible = False
+            Me.DataGridView1.Columns("Tempurature").Visible = False
         End If
         If Not options.Personal Then
-            Me.DataGridView1.Columns("health").Visible = False
-            Me.DataGridView1.Columns("weight").Visible = False
-            Me.DataGridView1.Columns("effort").Visible = False
-            Me.DataGridView1.Columns("restHr").Visible = False
+            Me.DataGridView1.Columns("Health").Visible = False
+            Me.DataGridView1.Columns("Weight").Visible = False
+            Me.DataGridView1.Columns("Effort").Visible = False
+            Me.DataGridView1.Columns("RestHr").Visible = False
         End If
         If Not options.Terrain Then
-            Me.DataGridView1.Columns("terrain").Visible = False
-            Me.DataGridView1.Columns("climb").Visible = False
-            Me.DataGridView1.Columns("descent").Visible = False
-            Me.DataGridView1.Columns("altitude").Visible = False
+            Me.DataGridView1.Columns("Terrain").Visible = False
+            Me.DataGridView1.Columns("Climb").Visible = False
+            Me.DataGridView1.Columns("Descent").Visible = False
+            Me.DataGridView1.Columns("Altitude").Visible = False
         End If
         If Not options.Power Then
-            Me.DataGridView1.Columns("powerAvg").Visible = False
-            Me.DataGridView1.Columns("powerMax").Visible = False
+            Me.DataGridView1.Columns("PowerAvg").Visible = False
+            Me.DataGridView1.Columns("PowerMax").Visible = False
         End If
         If Not options.Cadence Then
-            Me.DataGridView1.Columns("cadenceAvg").Visible = False
-            Me.DataGridView1.Columns("cadenceMax").Visible = False
+            Me.DataGridView1.Columns("CadenceAvg").Visible = False
+            Me.DataGridView1.Columns("CadenceMax").Visible = False
         End If
         If Not options.HeartRate Then
-            Me.DataGridView1.Columns("hrAvg").Visible = False
-            Me.DataGridView1.Columns("hrMax").Visible = False
-            Me.DataGridView1.Columns("hr90").Visible = False
-            Me.DataGridView1.Columns("hr80").Visible = False
-            Me.DataGridView1.Columns("hrLT80").Visible = False
+            Me.DataGridView1.Columns("HrAvg").Visible = False
+            Me.DataGridView1.Columns("HrMax").Visible = False
+            Me.DataGridView1.Columns("Hr90").Visible = False
+            Me.DataGridView1.Columns("Hr80").Visible = False
+            Me.DataGridView1.Columns("HrLT80").Visible = False
         End If
         If Not options.Calories Then
-            Me.DataGridView1.Columns("calories").Visible = False
+            Me.DataGridView1.Columns("Calories").Visible = False
         End If
         If Not options.Bike Then
-            Me.DataGridView1.Columns("bike").Visible = False
+            Me.DataGridView1.Columns("Bike").Visible = False
         End If
         If Not options.Route Then
-            Me.DataGridView1.Columns("route").Visible = False
+            Me.DataGridView1.Columns("Route").Visible = False
         End If
         If Not options.Notes Then
-            Me.DataGridView1.Columns("notes").Visible = False
+            Me.DataGridView1.Columns("Notes").Visible = False
         End If
         options = Nothing
     End Sub
