@@ -63,6 +63,8 @@ Public Class frmOptions
     Private Sub frmOptions_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With frmStart.cOptions
             rbImperial.Checked = .Imperial
+            ' Unchecking one radio button does not check the other, so Metric is set as well.
+            rbMetric.Checked = Not .Imperial
             ' Any Gender other than exactly "Male", including an empty one, selects Female.
             If .Gender = "Male" Then : rbMale.Checked = True : rbFemale.Checked = False
             Else : rbMale.Checked = False : rbFemale.Checked = True
