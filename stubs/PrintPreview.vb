@@ -23,6 +23,8 @@ Namespace Global.Stubs
             ' preview of the same document draw its pages again.
             doc.PrintController = New System.Drawing.Printing.StandardPrintController
             Dim dlg As New PrintPreviewDialog
+            ' Mono's preview has no caption; Windows' says this.
+            dlg.Text = "Print preview"
             dlg.Document = doc
             For Each c As Control In dlg.Controls
                 If TypeOf c Is ToolBar Then
