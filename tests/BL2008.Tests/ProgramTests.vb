@@ -97,7 +97,10 @@ Public Class ProgramTests
     <Fact>
     Public Sub CompactDataBaseKeepsTheRidesInTheProgramFolder()
         ' The program compacts the bikelog.mdb beside the running program, here the test runner's
-        ' folder, so this one test keeps its database there and removes it afterwards.
+        ' folder, so this one test keeps its database there and removes it afterwards. Its Kill and
+        ' Rename name the files with backslashes, which Mono takes as separators only with
+        ' MONO_IOMAP=all; without it the error box would wait unanswered.
+        Assert.Equal("all", Environment.GetEnvironmentVariable("MONO_IOMAP"))
         Dim sDir As String = Application.StartupPath
         Dim sMdb As String = IO.Path.Combine(sDir, "bikelog.mdb")
         Dim sNew As String = IO.Path.Combine(sDir, "bikelogNew.mdb")
