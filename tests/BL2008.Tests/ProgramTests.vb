@@ -71,6 +71,12 @@ Public Class ProgramTests
         Assert.False(r.gbWeather.Visible)
         Assert.True(r.txtNotes.Visible)
         r.Close()
+        ' So does the road log's grid.
+        Dim g As New frmBrowseRoad
+        g.Show()
+        Assert.False(g.DataGridView1.Columns("Wind").Visible)
+        Assert.True(g.DataGridView1.Columns("Notes").Visible)
+        g.Close()
         frm.Close()
     End Sub
 
