@@ -31,11 +31,13 @@ Public Class ProgramTests
     ''' </summary>
     Friend Shared Function StartSetUp(Optional ByVal choose As Action(Of frmOptions) = Nothing) As frmStart
         NewDatabase()
+        ' Made first, so the options form starts from the defaults and not from the options an
+        ' earlier test left in the main window.
+        Dim frm As frmStart = StartForm()
         Dim o As New frmOptions
         o.Show()
         If choose IsNot Nothing Then choose(o)
         o.btnSave.PerformClick()
-        Dim frm As frmStart = StartForm()
         frm.Show()
         Return frm
     End Function
