@@ -1,7 +1,7 @@
 ''' <summary>
 ''' J5 to J8: the road, mountain, trainer and personal logs, each driven through its browse form:
 ''' two entries added, one edited, one deleted from the grid and one from the entry form, a date
-''' filter set and removed, and the listing printed to frmPrintWrapper.
+''' filter set and removed, and the listing shown in frmPrintWrapper.
 ''' </summary>
 Public Class LogTests
 
@@ -10,50 +10,42 @@ Public Class LogTests
         Dim start As frmStart = StartWithEveryOption()
         Dim log As New frmBrowseRoad
         log.Show()
-        Dim avg As String = Nothing, refused As New List(Of DialogResult)
-        Dim offered As Dictionary(Of String, String()) = Nothing, loaded As Dictionary(Of String, String) = Nothing
-        Dim listing As String = Nothing
+        Dim refused As New List(Of DialogResult), offered As Dictionary(Of String, String()) = Nothing
+        Dim loaded As Dictionary(Of String, String) = Nothing
         Using d As New DialogDriver
             ' The first ride fills every box; 30 miles in 1:30:00 is 20 an hour.
-            d.Answer("Enter a Road Ride", Sub(f)
-                                              Fill(f, #5/1/2024#, FirstRide)
-                                              avg = DirectCast(f, frmEnterRide).txtAvgSp.Text
-                                              DirectCast(f, frmEnterRide).btnOK.PerformClick()
-                                          End Sub)
+            Enter(d, "Enter a Road Ride", #5/1/2024#, FirstRide)
             log.btnAdd.PerformClick()
-            Assert.Equal("20.00", avg)
-            Assert.Equal(Key("tblLogRoad", #5/1/2024#), CurrentKey(log.DataGridView1.CurrentRow))
+            Assert.Equal(20.0, Sql("SELECT AvgSpeed FROM tblLogRoad"))
+            Assert.Equal(Key("tblLogRoad", #5/1/2024#), CurrentKey(log.DataGridView1))
 
-            ' The second is refused with no time, then with no distance; its pick lists offer the
-            ' first ride's words.
-            d.Answer("Enter a Road Ride", Sub(f)
-                                              Dim r As frmEnterRide = DirectCast(f, frmEnterRide)
-                                              offered = PickLists.ToDictionary(Function(s) s, Function(s) DirectCast(Find(r, s), ComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
-                                              r.txtDistance.Text = "24"
-                                              r.btnOK.PerformClick()
-                                              refused.Add(r.DialogResult)
-                                              r.txtDistance.Text = ""
-                                              r.txtHH.Text = "1"
-                                              r.btnOK.PerformClick()
-                                              refused.Add(r.DialogResult)
-                                              Fill(r, #5/8/2024#, New Dictionary(Of String, String) From {{"txtDistance", "24"}, {"txtMM", "30"}, {"cmbPurpose", "Training"}})
-                                              r.btnOK.PerformClick()
-                                          End Sub).Answer("Problem", DialogResult.OK).Answer("Problem", DialogResult.OK)
+            ' The second is refused with no time, then with no distance, and the form stays open;
+            ' its pick lists offer the first ride's words.
+            Enter(d, "Enter a Road Ride", #5/8/2024#, Boxes("txtDistance", "24", "txtMM", "30", "cmbPurpose", "Training"),
+                  Sub(f)
+                      Dim r As frmEnterRide = DirectCast(f, frmEnterRide)
+                      offered = PickLists.ToDictionary(Function(s) s, Function(s) DirectCast(Find(r, s), ComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
+                      r.txtDistance.Text = "24"
+                      r.btnOK.PerformClick()
+                      refused.Add(r.DialogResult)
+                      r.txtDistance.Text = ""
+                      r.txtHH.Text = "1"
+                      r.btnOK.PerformClick()
+                      refused.Add(r.DialogResult)
+                  End Sub)
+            d.Answer("Problem", DialogResult.OK).Answer("Problem", DialogResult.OK)
             log.btnAdd.PerformClick()
             Assert.Equal(New DialogResult() {DialogResult.None, DialogResult.None}, refused.ToArray())
             For Each s As String In PickLists
                 Assert.Contains(FirstRide(s), offered(s))
             Next
             Assert.Equal(16.0, Sql("SELECT AvgSpeed FROM tblLogRoad WHERE RideDate = '2024-05-08 00:00:00'"))
-            Assert.Equal(Key("tblLogRoad", #5/8/2024#), CurrentKey(log.DataGridView1.CurrentRow))
+            Assert.Equal(2L, Sql("SELECT COUNT(*) FROM tblLogRoad"))
+            Assert.Equal(Key("tblLogRoad", #5/8/2024#), CurrentKey(log.DataGridView1))
 
             ' Edit shows every field of the first ride; a new distance gives a new speed.
             SelectRow(log.DataGridView1, Key("tblLogRoad", #5/1/2024#))
-            d.Answer("Enter a Road Ride", Sub(f)
-                                              loaded = Read(f, FirstRide.Keys)
-                                              Fill(f, #5/2/2024#, New Dictionary(Of String, String) From {{"txtDistance", "33"}})
-                                              DirectCast(f, frmEnterRide).btnOK.PerformClick()
-                                          End Sub)
+            Enter(d, "Enter a Road Ride", #5/2/2024#, Boxes("txtDistance", "33"), Sub(f) loaded = Read(f, FirstRide.Keys))
             log.btnEdit.PerformClick()
             Assert.Equal(FirstRide, loaded)
             Assert.Equal(22.0, Sql("SELECT AvgSpeed FROM tblLogRoad WHERE RideDate = '2024-05-02 00:00:00' AND Distance = 33 AND Notes = ?", FirstRide("txtNotes")))
@@ -64,11 +56,7 @@ Public Class LogTests
             Assert.Equal(1, log.DataGridView1.RowCount)
             log.btnRemoveFilter.PerformClick()
             Assert.Equal(2, log.DataGridView1.RowCount)
-            d.Answer("Print Wrapper", Sub(f)
-                                          listing = DirectCast(f, frmPrintWrapper).txtDisplayPage.Text
-                                          DirectCast(f, frmPrintWrapper).btnExit.PerformClick()
-                                      End Sub)
-            log.btnPrint.PerformClick()
+            Dim listing As String = PrintedListing(d, log.btnPrint)
             Assert.Contains("   33.00  01:30:00   22.00  Training", listing)
             Assert.Contains("   24.00  01:30:00   16.00  Training", listing)
 
@@ -78,7 +66,7 @@ Public Class LogTests
             log.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(1L, Sql("SELECT COUNT(*) FROM tblLogRoad WHERE RideDate = '2024-05-02 00:00:00'"))
             Assert.Equal(1, log.DataGridView1.RowCount)
-            d.Answer("Enter a Road Ride", Sub(f) DirectCast(f, frmEnterRide).btnDelete.PerformClick()).Answer("Confirm", DialogResult.Yes)
+            DeleteInForm(d, "Enter a Road Ride")
             log.btnEdit.PerformClick()
             Assert.Equal(0L, Sql("SELECT COUNT(*) FROM tblLogRoad"))
             Assert.Equal(0, log.DataGridView1.RowCount)
@@ -90,7 +78,7 @@ Public Class LogTests
 
     ''' <summary>
     ''' The entry form itself is the road log's (above); this drives the mountain browse form's own
-    ''' code, with two road rides holding the same keys as the mountain rides.
+    ''' code, opened from the menu, with two road rides holding the keys the mountain rides get.
     ''' </summary>
     <Fact>
     Public Sub MountainLogKeepsItsRidesApartFromTheRoadLog()
@@ -100,27 +88,17 @@ Public Class LogTests
         Next
         start.EnterARideToolStripMenuItem1.PerformClick()
         Dim log As frmBrowseMountain = Application.OpenForms.OfType(Of frmBrowseMountain).Single()
-        Dim loaded As Dictionary(Of String, String) = Nothing, listing As String = Nothing
+        Dim loaded As Dictionary(Of String, String) = Nothing
         Using d As New DialogDriver
-            d.Answer("Enter a Mountain Bike Ride", Sub(f)
-                                                       Fill(f, #6/1/2024#, FirstRide)
-                                                       DirectCast(f, frmEnterRide).btnOK.PerformClick()
-                                                   End Sub)
+            Enter(d, "Enter a Mountain Bike Ride", #6/1/2024#, FirstRide)
             log.btnAdd.PerformClick()
-            d.Answer("Enter a Mountain Bike Ride", Sub(f)
-                                                       Fill(f, #6/8/2024#, New Dictionary(Of String, String) From {{"txtDistance", "12"}, {"txtHH", "1"}})
-                                                       DirectCast(f, frmEnterRide).btnOK.PerformClick()
-                                                   End Sub)
+            Enter(d, "Enter a Mountain Bike Ride", #6/8/2024#, Boxes("txtDistance", "12", "txtHH", "1"))
             log.btnAdd.PerformClick()
             Assert.Equal(2, log.DataGridView1.RowCount)
-            Assert.Equal(Key("tblLogMountain", #6/8/2024#), CurrentKey(log.DataGridView1.CurrentRow))
+            Assert.Equal(Key("tblLogMountain", #6/8/2024#), CurrentKey(log.DataGridView1))
 
             SelectRow(log.DataGridView1, Key("tblLogMountain", #6/1/2024#))
-            d.Answer("Enter a Mountain Bike Ride", Sub(f)
-                                                       loaded = Read(f, FirstRide.Keys)
-                                                       Fill(f, #6/2/2024#, New Dictionary(Of String, String) From {{"txtDistance", "36"}})
-                                                       DirectCast(f, frmEnterRide).btnOK.PerformClick()
-                                                   End Sub)
+            Enter(d, "Enter a Mountain Bike Ride", #6/2/2024#, Boxes("txtDistance", "36"), Sub(f) loaded = Read(f, FirstRide.Keys))
             log.btnEdit.PerformClick()
             Assert.Equal(FirstRide, loaded)
             Assert.Equal(24.0, Sql("SELECT AvgSpeed FROM tblLogMountain WHERE RideDate = '2024-06-02 00:00:00' AND Notes = ?", FirstRide("txtNotes")))
@@ -130,11 +108,7 @@ Public Class LogTests
             Assert.Equal(1, log.DataGridView1.RowCount)
             log.btnRemoveFilter.PerformClick()
             Assert.Equal(2, log.DataGridView1.RowCount)
-            d.Answer("Print Wrapper", Sub(f)
-                                          listing = DirectCast(f, frmPrintWrapper).txtDisplayPage.Text
-                                          DirectCast(f, frmPrintWrapper).btnExit.PerformClick()
-                                      End Sub)
-            log.btnPrint.PerformClick()
+            Dim listing As String = PrintedListing(d, log.btnPrint)
             Assert.Contains("   36.00  01:30:00   24.00  Training", listing)
             Assert.Contains("   12.00  01:00:00   12.00  ", listing)
 
@@ -143,7 +117,7 @@ Public Class LogTests
             log.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(1L, Sql("SELECT COUNT(*) FROM tblLogMountain WHERE RideDate = '2024-06-02 00:00:00'"))
             Assert.Equal(1, log.DataGridView1.RowCount)
-            d.Answer("Enter a Mountain Bike Ride", Sub(f) DirectCast(f, frmEnterRide).btnDelete.PerformClick()).Answer("Confirm", DialogResult.Yes)
+            DeleteInForm(d, "Enter a Mountain Bike Ride")
             log.btnEdit.PerformClick()
             Assert.Equal(0L, Sql("SELECT COUNT(*) FROM tblLogMountain"))
             Assert.Equal(0, log.DataGridView1.RowCount)
@@ -159,43 +133,35 @@ Public Class LogTests
         Dim start As frmStart = StartWithEveryOption()
         Dim log As New frmBrowseTrainer
         log.Show()
-        Dim first As New Dictionary(Of String, String) From {
-            {"txtDistance", "15"}, {"txtHH", "0"}, {"txtMM", "45"}, {"txtSS", "0"}, {"cmbPurpose", "Recovery"},
-            {"cmbHealth", "Good"}, {"cmbEffort", "Easy"}, {"txtHRAvg", "120"}, {"txtHRMax", "150"},
-            {"txtHR90", "5"}, {"txtHR80", "20"}, {"txtHRlt80", "75"}, {"txtCalories", "450"}, {"txtNotes", "Rollers"}}
-        Dim avg As String = Nothing, refused As DialogResult, offered As String() = Nothing
-        Dim loaded As Dictionary(Of String, String) = Nothing, listing As String = Nothing
+        Dim first As Dictionary(Of String, String) = Boxes(
+            "txtDistance", "15", "txtHH", "0", "txtMM", "45", "txtSS", "0", "cmbPurpose", "Recovery",
+            "cmbHealth", "Good", "cmbEffort", "Easy", "txtHRAvg", "120", "txtHRMax", "150",
+            "txtHR90", "5", "txtHR80", "20", "txtHRlt80", "75", "txtCalories", "450", "txtNotes", "Rollers")
+        Dim refused As DialogResult, offered As String() = Nothing, loaded As Dictionary(Of String, String) = Nothing
         Using d As New DialogDriver
-            d.Answer("Add/Edit Trainer Session", Sub(f)
-                                                     Fill(f, #3/1/2024#, first)
-                                                     avg = DirectCast(f, frmEnterTrainer).txtAvgSp.Text
-                                                     DirectCast(f, frmEnterTrainer).btnOK.PerformClick()
-                                                 End Sub)
+            ' 15 miles in 45 minutes is 20 an hour.
+            Enter(d, "Add/Edit Trainer Session", #3/1/2024#, first)
             log.btnAdd.PerformClick()
-            Assert.Equal("20.00", avg)
-            Assert.Equal(Key("trainers", #3/1/2024#), CurrentKey(log.dgBrowse.CurrentRow))
+            Assert.Equal(20.0, Sql("SELECT AvgSpeed FROM trainers"))
+            Assert.Equal(Key("trainers", #3/1/2024#), CurrentKey(log.dgBrowse))
 
             ' Refused with no time; the pick lists offer the first session's words.
-            d.Answer("Add/Edit Trainer Session", Sub(f)
-                                                     Dim t As frmEnterTrainer = DirectCast(f, frmEnterTrainer)
-                                                     offered = {t.cmbPurpose, t.cmbHealth, t.cmbEffort}.SelectMany(Function(c) c.Items.Cast(Of Object)).Select(Function(o) o.ToString()).ToArray()
-                                                     t.txtDistance.Text = "10"
-                                                     t.btnOK.PerformClick()
-                                                     refused = t.DialogResult
-                                                     Fill(t, #3/8/2024#, New Dictionary(Of String, String) From {{"txtMM", "30"}, {"cmbPurpose", "Recovery"}})
-                                                     t.btnOK.PerformClick()
-                                                 End Sub).Answer("Problem", DialogResult.OK)
+            Enter(d, "Add/Edit Trainer Session", #3/8/2024#, Boxes("txtMM", "30", "cmbPurpose", "Recovery"),
+                  Sub(f)
+                      Dim t As frmEnterTrainer = DirectCast(f, frmEnterTrainer)
+                      offered = {t.cmbPurpose, t.cmbHealth, t.cmbEffort}.SelectMany(Function(c) c.Items.Cast(Of Object)).Select(Function(o) o.ToString()).ToArray()
+                      t.txtDistance.Text = "10"
+                      t.btnOK.PerformClick()
+                      refused = t.DialogResult
+                  End Sub)
+            d.Answer("Problem", DialogResult.OK)
             log.btnAdd.PerformClick()
             Assert.Equal(DialogResult.None, refused)
             Assert.Equal({"Recovery", "Good", "Easy"}, {"Recovery", "Good", "Easy"}.Intersect(offered))
             Assert.Equal(20.0, Sql("SELECT AvgSpeed FROM trainers WHERE RideDate = '2024-03-08 00:00:00'"))
 
             SelectRow(log.dgBrowse, Key("trainers", #3/1/2024#))
-            d.Answer("Add/Edit Trainer Session", Sub(f)
-                                                     loaded = Read(f, first.Keys)
-                                                     Fill(f, #3/2/2024#, New Dictionary(Of String, String) From {{"txtDistance", "18"}})
-                                                     DirectCast(f, frmEnterTrainer).btnOK.PerformClick()
-                                                 End Sub)
+            Enter(d, "Add/Edit Trainer Session", #3/2/2024#, Boxes("txtDistance", "18"), Sub(f) loaded = Read(f, first.Keys))
             log.btnEdit.PerformClick()
             Assert.Equal(first, loaded)
             Assert.Equal(24.0, Sql("SELECT AvgSpeed FROM trainers WHERE RideDate = '2024-03-02 00:00:00' AND Comments = 'Rollers'"))
@@ -205,20 +171,17 @@ Public Class LogTests
             Assert.Equal(1, log.dgBrowse.RowCount)
             log.btnRemoveFilter.PerformClick()
             Assert.Equal(2, log.dgBrowse.RowCount)
-            d.Answer("Print Wrapper", Sub(f)
-                                          listing = DirectCast(f, frmPrintWrapper).txtDisplayPage.Text
-                                          DirectCast(f, frmPrintWrapper).btnExit.PerformClick()
-                                      End Sub)
-            log.btnPrint.PerformClick()
+            Dim listing As String = PrintedListing(d, log.btnPrint)
             Assert.Contains("   18.00  00:45:00   24.00  Recovery", listing)
             Assert.Contains("   10.00  00:30:00   20.00  Recovery", listing)
 
+            ' The grid keeps showing the session left in the table.
             SelectRow(log.dgBrowse, Key("trainers", #3/8/2024#))
             d.Answer("Confirm", DialogResult.Yes)
             log.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(1L, Sql("SELECT COUNT(*) FROM trainers WHERE RideDate = '2024-03-02 00:00:00'"))
             Assert.Equal(1, log.dgBrowse.RowCount)
-            d.Answer("Add/Edit Trainer Session", Sub(f) DirectCast(f, frmEnterTrainer).btnDelete.PerformClick()).Answer("Confirm", DialogResult.Yes)
+            DeleteInForm(d, "Add/Edit Trainer Session")
             log.btnEdit.PerformClick()
             Assert.Equal(0L, Sql("SELECT COUNT(*) FROM trainers"))
             Assert.Equal(0, log.dgBrowse.RowCount)
@@ -233,30 +196,21 @@ Public Class LogTests
         Dim start As frmStart = StartWithEveryOption()
         Dim log As New frmBrowsePersonal
         log.Show()
-        Dim first As New Dictionary(Of String, String) From {{"txtWeight", "172.5"}, {"txtRestPulse", "58"}, {"txtBP", "120/80"}}
-        Dim addButtons As String = Nothing, editButtons As String = Nothing
-        Dim loaded As Dictionary(Of String, String) = Nothing, listing As String = Nothing
+        Dim first As Dictionary(Of String, String) = Boxes("txtWeight", "172.5", "txtRestPulse", "58", "txtBP", "120/80")
+        Dim addButtons As String = Nothing, editButtons As String = Nothing, loaded As Dictionary(Of String, String) = Nothing
         Using d As New DialogDriver
-            d.Answer("Enter Personal Information", Sub(f)
-                                                       addButtons = Layout(f)
-                                                       Fill(f, #2/1/2024#, first)
-                                                       DirectCast(f, frmEnterPersonal).btnOK.PerformClick()
-                                                   End Sub)
+            Enter(d, "Enter Personal Information", #2/1/2024#, first, Sub(f) addButtons = Layout(f))
             log.btnAdd.PerformClick()
-            d.Answer("Enter Personal Information", Sub(f)
-                                                       Fill(f, #2/8/2024#, New Dictionary(Of String, String) From {{"txtWeight", "170"}, {"txtRestPulse", "56"}, {"txtBP", "118/76"}})
-                                                       DirectCast(f, frmEnterPersonal).btnOK.PerformClick()
-                                                   End Sub)
+            Enter(d, "Enter Personal Information", #2/8/2024#, Boxes("txtWeight", "170", "txtRestPulse", "56", "txtBP", "118/76"))
             log.btnAdd.PerformClick()
-            Assert.Equal(Key("personal", #2/8/2024#), CurrentKey(log.DataGridView1.CurrentRow))
+            Assert.Equal(Key("personal", #2/8/2024#), CurrentKey(log.DataGridView1))
 
             SelectRow(log.DataGridView1, Key("personal", #2/1/2024#))
-            d.Answer("Enter Personal Information", Sub(f)
-                                                       editButtons = Layout(f)
-                                                       loaded = Read(f, first.Keys)
-                                                       Fill(f, #2/2/2024#, New Dictionary(Of String, String) From {{"txtWeight", "171"}})
-                                                       DirectCast(f, frmEnterPersonal).btnOK.PerformClick()
-                                                   End Sub)
+            Enter(d, "Enter Personal Information", #2/2/2024#, Boxes("txtWeight", "171"),
+                  Sub(f)
+                      editButtons = Layout(f)
+                      loaded = Read(f, first.Keys)
+                  End Sub)
             log.btnEdit.PerformClick()
             Assert.Equal(first, loaded)
             Assert.Equal(171.0, Sql("SELECT Weight FROM personal WHERE EnterDate = '2024-02-02 00:00:00' AND BloodPressure = '120/80'"))
@@ -269,11 +223,7 @@ Public Class LogTests
             Assert.Equal(1, log.DataGridView1.RowCount)
             log.btnRemoveFilter.PerformClick()
             Assert.Equal(2, log.DataGridView1.RowCount)
-            d.Answer("Print Wrapper", Sub(f)
-                                          listing = DirectCast(f, frmPrintWrapper).txtDisplayPage.Text
-                                          DirectCast(f, frmPrintWrapper).btnExit.PerformClick()
-                                      End Sub)
-            log.btnPrint.PerformClick()
+            Dim listing As String = PrintedListing(d, log.btnPrint)
             Assert.Contains("171.00     58   120/80", listing)
             Assert.Contains("170.00     56   118/76", listing)
 
@@ -282,7 +232,8 @@ Public Class LogTests
             log.BindingNavigatorDeleteItem.PerformClick()
             Assert.Equal(1L, Sql("SELECT COUNT(*) FROM personal WHERE EnterDate = '2024-02-02 00:00:00'"))
             Assert.Equal(1, log.DataGridView1.RowCount)
-            d.Answer("Enter Personal Information", Sub(f) DirectCast(f, frmEnterPersonal).btnDelete.PerformClick()).Answer("Confirm", DialogResult.Yes)
+            ' The last entry, so the grid is left empty.
+            DeleteInForm(d, "Enter Personal Information")
             log.btnEdit.PerformClick()
             Assert.Equal(0L, Sql("SELECT COUNT(*) FROM personal"))
             Assert.Equal(0, log.DataGridView1.RowCount)
@@ -294,7 +245,7 @@ Public Class LogTests
 
     ''' <summary>
     ''' The visible buttons left to right with their tops, and whether the space before, between
-    ''' and after them is the same (to the pixel the division leaves over).
+    ''' and after them is the same (to the few pixels the division leaves over).
     ''' </summary>
     Private Function Layout(ByVal f As Form) As String
         Dim btns = f.Controls.OfType(Of Button).Where(Function(b) b.Visible).OrderBy(Function(b) b.Left).ToList()
@@ -333,24 +284,15 @@ Friend Module LogSupport
     Friend ReadOnly PickLists As String() = {"cmbPurpose", "cmbWind", "cmbWeather", "cmbHealth", "cmbEffort", "cmbTerrain", "cmbBike"}
 
     ''' <summary>
-    ''' A fresh database set up through Bike Log Options with every choice ticked, and the main
-    ''' window shown, so frmStart.cOptions holds them.
+    ''' A new database whose Bike Log Options have every choice ticked, and the main window
+    ''' shown, so frmStart.cOptions holds them.
     ''' </summary>
     Friend Function StartWithEveryOption() As frmStart
-        NewDatabase()
-        Dim frm As frmStart = StartForm()
-        Using d As New DialogDriver
-            d.Answer("Set up required", DialogResult.OK)
-            d.Answer("Select Bike Log Options", Sub(f)
-                                                   Dim o As frmOptions = DirectCast(f, frmOptions)
-                                                   For Each cb As CheckBox In {o.cbWeather, o.cbPersonal, o.cbTerrain, o.cbPower, o.cbCadence, o.cbHR, o.cbBike, o.cbCalories, o.cbRoute, o.cbNotes}
-                                                       cb.Checked = True
-                                                   Next
-                                                   o.btnSave.PerformClick()
-                                               End Sub)
-            frm.Show()
-        End Using
-        Return frm
+        Return ProgramTests.StartSetUp(Sub(o)
+                                           For Each cb As CheckBox In {o.cbWeather, o.cbPersonal, o.cbTerrain, o.cbPower, o.cbCadence, o.cbHR, o.cbBike, o.cbCalories, o.cbRoute, o.cbNotes}
+                                               cb.Checked = True
+                                           Next
+                                       End Sub)
     End Function
 
     Friend Function Find(ByVal f As Form, ByVal sName As String) As Control
@@ -412,6 +354,54 @@ Friend Module LogSupport
 
     Friend Function CurrentKey(ByVal row As DataGridViewRow) As Long
         Return CLng(row.Cells("KeyOrder").Value)
+    End Function
+
+    Friend Function CurrentKey(ByVal grid As DataGridView) As Long
+        Return CurrentKey(grid.CurrentRow)
+    End Function
+
+    ''' <summary>
+    ''' Box names and their texts, in pairs.
+    ''' </summary>
+    Friend Function Boxes(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
+        Dim values As New Dictionary(Of String, String)
+        For i As Integer = 0 To pairs.Length - 2 Step 2
+            values.Add(pairs(i), pairs(i + 1))
+        Next
+        Return values
+    End Function
+
+    ''' <summary>
+    ''' Answers the next entry form: first whatever look does (read it, try it), then the date and
+    ''' the boxes, then OK.
+    ''' </summary>
+    Friend Sub Enter(ByVal d As DialogDriver, ByVal sCaption As String, ByVal day As Date, ByVal values As IDictionary(Of String, String), Optional ByVal look As Action(Of Form) = Nothing)
+        d.Answer(sCaption, Sub(f)
+                               If look IsNot Nothing Then look(f)
+                               Fill(f, day, values)
+                               DirectCast(Find(f, "btnOK"), Button).PerformClick()
+                           End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next entry form with its Delete button, and Yes to the question.
+    ''' </summary>
+    Friend Sub DeleteInForm(ByVal d As DialogDriver, ByVal sCaption As String)
+        d.Answer(sCaption, Sub(f) DirectCast(Find(f, "btnDelete"), Button).PerformClick())
+        d.Answer("Confirm", DialogResult.Yes)
+    End Sub
+
+    ''' <summary>
+    ''' Clicks the log's Print button and returns the page frmPrintWrapper shows.
+    ''' </summary>
+    Friend Function PrintedListing(ByVal d As DialogDriver, ByVal btnPrint As Button) As String
+        Dim sPage As String = Nothing
+        d.Answer("Print Wrapper", Sub(f)
+                                      sPage = DirectCast(f, frmPrintWrapper).txtDisplayPage.Text
+                                      DirectCast(f, frmPrintWrapper).btnExit.PerformClick()
+                                  End Sub)
+        btnPrint.PerformClick()
+        Return sPage
     End Function
 
 End Module
