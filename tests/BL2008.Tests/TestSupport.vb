@@ -1,4 +1,3 @@
-' LEAD'S NOTE TO THE DEVELOPER OF THIS WORKTREE (delete this line before committing): read /tmp/common.md now; it holds the rules for this work, how to run the tests, and what to report.
 Imports System.IO
 
 ' The forms share the process's current folder and database file, so tests run one at a time.
