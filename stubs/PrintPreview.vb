@@ -1,4 +1,4 @@
-' The print preview that the PrintForm and Chart stand-ins show. It is here for them because
+' Part of the stand-ins off Windows: the print preview that the PrintForm and Chart stand-ins show. It is here for them because
 ' Mono's PrintPreviewDialog, which they use, has two faults: it lays every page out portrait,
 ' and its print button only writes "do print here" to the console.
 Namespace Global.Stubs
