@@ -51,25 +51,13 @@ Public Class LogTests
             Assert.Equal(22.0, Sql("SELECT AvgSpeed FROM tblLogRoad WHERE RideDate = '2024-05-02 00:00:00' AND Distance = 33 AND Notes = ?", FirstRide("txtNotes")))
 
             ' Filtered to the second week, then not; the listing holds both rides.
-            FilterDates(d, #5/5/2024#, #5/31/2024#)
-            log.btnFilterEntries.PerformClick()
-            Assert.Equal(1, log.DataGridView1.RowCount)
-            log.btnRemoveFilter.PerformClick()
-            Assert.Equal(2, log.DataGridView1.RowCount)
+            FilterToOneOfTwo(d, log.DataGridView1, log.btnFilterEntries, log.btnRemoveFilter, #5/5/2024#, #5/31/2024#)
             Dim listing As String = PrintedListing(d, log.btnPrint)
             Assert.Contains("   33.00  01:30:00   22.00  Training", listing)
             Assert.Contains("   24.00  01:30:00   16.00  Training", listing)
 
             ' The second ride goes from the grid's navigator, the first from its entry form.
-            SelectRow(log.DataGridView1, Key("tblLogRoad", #5/8/2024#))
-            d.Answer("Confirm", DialogResult.Yes)
-            log.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(1L, Sql("SELECT COUNT(*) FROM tblLogRoad WHERE RideDate = '2024-05-02 00:00:00'"))
-            Assert.Equal(1, log.DataGridView1.RowCount)
-            DeleteInForm(d, "Enter a Road Ride")
-            log.btnEdit.PerformClick()
-            Assert.Equal(0L, Sql("SELECT COUNT(*) FROM tblLogRoad"))
-            Assert.Equal(0, log.DataGridView1.RowCount)
+            DeleteFromGridThenForm(d, "Enter a Road Ride", "tblLogRoad", log.DataGridView1, log.BindingNavigatorDeleteItem, log.btnEdit, #5/8/2024#, #5/2/2024#)
             Assert.Equal(0, d.Pending)
         End Using
         log.Close()
@@ -103,24 +91,12 @@ Public Class LogTests
             Assert.Equal(FirstRide, loaded)
             Assert.Equal(24.0, Sql("SELECT AvgSpeed FROM tblLogMountain WHERE RideDate = '2024-06-02 00:00:00' AND Notes = ?", FirstRide("txtNotes")))
 
-            FilterDates(d, #6/5/2024#, #6/30/2024#)
-            log.btnFilterEntries.PerformClick()
-            Assert.Equal(1, log.DataGridView1.RowCount)
-            log.btnRemoveFilter.PerformClick()
-            Assert.Equal(2, log.DataGridView1.RowCount)
+            FilterToOneOfTwo(d, log.DataGridView1, log.btnFilterEntries, log.btnRemoveFilter, #6/5/2024#, #6/30/2024#)
             Dim listing As String = PrintedListing(d, log.btnPrint)
             Assert.Contains("   36.00  01:30:00   24.00  Training", listing)
             Assert.Contains("   12.00  01:00:00   12.00  ", listing)
 
-            SelectRow(log.DataGridView1, Key("tblLogMountain", #6/8/2024#))
-            d.Answer("Confirm", DialogResult.Yes)
-            log.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(1L, Sql("SELECT COUNT(*) FROM tblLogMountain WHERE RideDate = '2024-06-02 00:00:00'"))
-            Assert.Equal(1, log.DataGridView1.RowCount)
-            DeleteInForm(d, "Enter a Mountain Bike Ride")
-            log.btnEdit.PerformClick()
-            Assert.Equal(0L, Sql("SELECT COUNT(*) FROM tblLogMountain"))
-            Assert.Equal(0, log.DataGridView1.RowCount)
+            DeleteFromGridThenForm(d, "Enter a Mountain Bike Ride", "tblLogMountain", log.DataGridView1, log.BindingNavigatorDeleteItem, log.btnEdit, #6/8/2024#, #6/2/2024#)
             Assert.Equal(2L, Sql("SELECT COUNT(*) FROM tblLogRoad"))
             Assert.Equal(0, d.Pending)
         End Using
@@ -166,25 +142,13 @@ Public Class LogTests
             Assert.Equal(first, loaded)
             Assert.Equal(24.0, Sql("SELECT AvgSpeed FROM trainers WHERE RideDate = '2024-03-02 00:00:00' AND Comments = 'Rollers'"))
 
-            FilterDates(d, #3/5/2024#, #3/31/2024#)
-            log.btnFilterEntries.PerformClick()
-            Assert.Equal(1, log.dgBrowse.RowCount)
-            log.btnRemoveFilter.PerformClick()
-            Assert.Equal(2, log.dgBrowse.RowCount)
+            FilterToOneOfTwo(d, log.dgBrowse, log.btnFilterEntries, log.btnRemoveFilter, #3/5/2024#, #3/31/2024#)
             Dim listing As String = PrintedListing(d, log.btnPrint)
             Assert.Contains("   18.00  00:45:00   24.00  Recovery", listing)
             Assert.Contains("   10.00  00:30:00   20.00  Recovery", listing)
 
             ' The grid keeps showing the session left in the table.
-            SelectRow(log.dgBrowse, Key("trainers", #3/8/2024#))
-            d.Answer("Confirm", DialogResult.Yes)
-            log.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(1L, Sql("SELECT COUNT(*) FROM trainers WHERE RideDate = '2024-03-02 00:00:00'"))
-            Assert.Equal(1, log.dgBrowse.RowCount)
-            DeleteInForm(d, "Add/Edit Trainer Session")
-            log.btnEdit.PerformClick()
-            Assert.Equal(0L, Sql("SELECT COUNT(*) FROM trainers"))
-            Assert.Equal(0, log.dgBrowse.RowCount)
+            DeleteFromGridThenForm(d, "Add/Edit Trainer Session", "trainers", log.dgBrowse, log.BindingNavigatorDeleteItem, log.btnEdit, #3/8/2024#, #3/2/2024#)
             Assert.Equal(0, d.Pending)
         End Using
         log.Close()
@@ -218,25 +182,13 @@ Public Class LogTests
             Assert.Equal("btnOK 219, btnCancel 219; gaps even", addButtons)
             Assert.Equal("btnOK 219, btnCancel 219, btnDelete 219; gaps even", editButtons)
 
-            FilterDates(d, #2/5/2024#, #2/29/2024#)
-            log.btnFilterEntries.PerformClick()
-            Assert.Equal(1, log.DataGridView1.RowCount)
-            log.btnRemoveFilter.PerformClick()
-            Assert.Equal(2, log.DataGridView1.RowCount)
+            FilterToOneOfTwo(d, log.DataGridView1, log.btnFilterEntries, log.btnRemoveFilter, #2/5/2024#, #2/29/2024#)
             Dim listing As String = PrintedListing(d, log.btnPrint)
             Assert.Contains("171.00     58   120/80", listing)
             Assert.Contains("170.00     56   118/76", listing)
 
-            SelectRow(log.DataGridView1, Key("personal", #2/8/2024#))
-            d.Answer("Confirm", DialogResult.Yes)
-            log.BindingNavigatorDeleteItem.PerformClick()
-            Assert.Equal(1L, Sql("SELECT COUNT(*) FROM personal WHERE EnterDate = '2024-02-02 00:00:00'"))
-            Assert.Equal(1, log.DataGridView1.RowCount)
             ' The last entry, so the grid is left empty.
-            DeleteInForm(d, "Enter Personal Information")
-            log.btnEdit.PerformClick()
-            Assert.Equal(0L, Sql("SELECT COUNT(*) FROM personal"))
-            Assert.Equal(0, log.DataGridView1.RowCount)
+            DeleteFromGridThenForm(d, "Enter Personal Information", "personal", log.DataGridView1, log.BindingNavigatorDeleteItem, log.btnEdit, #2/8/2024#, #2/2/2024#)
             Assert.Equal(0, d.Pending)
         End Using
         log.Close()
@@ -320,23 +272,47 @@ Friend Module LogSupport
     End Function
 
     ''' <summary>
-    ''' Answers frmSelect2Dates with the two dates.
+    ''' Filters the log to the dates from first to last, which hold one of its two entries, then
+    ''' removes the filter, answering frmSelect2Dates with the two dates.
     ''' </summary>
-    Friend Sub FilterDates(ByVal d As DialogDriver, ByVal first As Date, ByVal last As Date)
+    Friend Sub FilterToOneOfTwo(ByVal d As DialogDriver, ByVal grid As DataGridView, ByVal btnFilter As ToolStripItem, ByVal btnRemove As ToolStripItem, ByVal first As Date, ByVal last As Date)
         d.Answer("Select Two Dates", Sub(f)
                                          Dim s As frmSelect2Dates = DirectCast(f, frmSelect2Dates)
                                          s.dpBeginDate.Value = first
                                          s.dpEndDate.Value = last
                                          s.btnOK.PerformClick()
                                      End Sub)
+        btnFilter.PerformClick()
+        Assert.Equal(1, grid.RowCount)
+        btnRemove.PerformClick()
+        Assert.Equal(2, grid.RowCount)
+    End Sub
+
+    ''' <summary>
+    ''' Deletes the entry of day gone with the grid's navigator, leaving the one of day kept, then
+    ''' that one with its entry form's Delete, leaving the log empty.
+    ''' </summary>
+    Friend Sub DeleteFromGridThenForm(ByVal d As DialogDriver, ByVal sCaption As String, ByVal sTable As String, ByVal grid As DataGridView, ByVal navDelete As ToolStripItem, ByVal btnEdit As Button, ByVal gone As Date, ByVal kept As Date)
+        SelectRow(grid, Key(sTable, gone))
+        d.Answer("Confirm", DialogResult.Yes)
+        navDelete.PerformClick()
+        Assert.Equal(1L, Sql("SELECT COUNT(*) FROM " & sTable & " WHERE " & DateColumn(sTable) & " = ?", kept.ToString("yyyy-MM-dd HH:mm:ss")))
+        Assert.Equal(1, grid.RowCount)
+        DeleteInForm(d, sCaption)
+        btnEdit.PerformClick()
+        Assert.Equal(0L, Sql("SELECT COUNT(*) FROM " & sTable))
+        Assert.Equal(0, grid.RowCount)
     End Sub
 
     ''' <summary>
     ''' The key of the one entry of a log table on that day.
     ''' </summary>
     Friend Function Key(ByVal sTable As String, ByVal day As Date) As Long
-        Dim sDate As String = If(sTable = "personal", "EnterDate", "RideDate")
-        Return CLng(Sql("SELECT KeyOrder FROM " & sTable & " WHERE " & sDate & " = ?", day.ToString("yyyy-MM-dd HH:mm:ss")))
+        Return CLng(Sql("SELECT KeyOrder FROM " & sTable & " WHERE " & DateColumn(sTable) & " = ?", day.ToString("yyyy-MM-dd HH:mm:ss")))
+    End Function
+
+    Private Function DateColumn(ByVal sTable As String) As String
+        Return If(sTable = "personal", "EnterDate", "RideDate")
     End Function
 
     ''' <summary>

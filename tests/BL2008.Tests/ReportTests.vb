@@ -18,6 +18,23 @@ Public Class ReportTests
     End Function
 
     ''' <summary>
+    ''' Answers frmStats1 with the period that pick gives and the two dates, then Graph and Done,
+    ''' clicked from the dialog's own loop, so the chart that Graph opens is answered too.
+    ''' </summary>
+    Private Shared Sub ChartData(ByVal d As DialogDriver, ByVal pick As Func(Of frmStats1, RadioButton), ByVal dBegin As Date, ByVal dEnd As Date)
+        d.Answer("Chart Data", Sub(f)
+                                   Dim s1 As frmStats1 = DirectCast(f, frmStats1)
+                                   pick(s1).Checked = True
+                                   s1.dtBegin.Value = dBegin
+                                   s1.dtEnd.Value = dEnd
+                                   s1.BeginInvoke(Sub()
+                                                      s1.btnGraph.PerformClick()
+                                                      s1.btnDone.PerformClick()
+                                                  End Sub)
+                               End Sub)
+    End Sub
+
+    ''' <summary>
     ''' The text of a message box (Mono's message box form keeps it in msgbox_text).
     ''' </summary>
     Private Shared Function MessageText(ByVal f As Form) As String
@@ -76,18 +93,8 @@ Public Class ReportTests
         Dim sTitle As String = ""
         Dim aLines As New List(Of String)
         Using d As New DialogDriver
-            d.Answer("Chart Data", Sub(f)
-                                       Dim s1 As frmStats1 = DirectCast(f, frmStats1)
-                                       s1.rbWeek.Checked = True
-                                       ' A Wednesday to a Tuesday: whole weeks 3 to 9, 10 to 16, 17 to 23 March.
-                                       s1.dtBegin.Value = #3/6/2024#
-                                       s1.dtEnd.Value = #3/19/2024#
-                                       ' Clicked from the dialog's own loop, so the next dialog is answered too.
-                                       s1.BeginInvoke(Sub()
-                                                          s1.btnGraph.PerformClick()
-                                                          s1.btnDone.PerformClick()
-                                                      End Sub)
-                                   End Sub)
+            ' A Wednesday to a Tuesday: whole weeks 3 to 9, 10 to 16, 17 to 23 March.
+            ChartData(d, Function(s1) s1.rbWeek, #3/6/2024#, #3/19/2024#)
             d.Answer("Chart Your Rides", Sub(f)
                                              Dim s2 As frmStats2 = DirectCast(f, frmStats2)
                                              aDistance = s2.chart1.Series("Miles").Points.Select(Function(p) p.YValue).ToArray()
@@ -129,16 +136,7 @@ Public Class ReportTests
         Dim sTitle As String = ""
         Dim aLines As New List(Of String)
         Using d As New DialogDriver
-            d.Answer("Chart Data", Sub(f)
-                                       Dim s1 As frmStats1 = DirectCast(f, frmStats1)
-                                       s1.rbMonth.Checked = True
-                                       s1.dtBegin.Value = #1/15/2024#
-                                       s1.dtEnd.Value = #2/10/2024#
-                                       s1.BeginInvoke(Sub()
-                                                          s1.btnGraph.PerformClick()
-                                                          s1.btnDone.PerformClick()
-                                                      End Sub)
-                                   End Sub)
+            ChartData(d, Function(s1) s1.rbMonth, #1/15/2024#, #2/10/2024#)
             d.Answer("Chart Your Rides", Sub(f)
                                              Dim s2 As frmStats2 = DirectCast(f, frmStats2)
                                              sTitle = s2.chart1.Titles(0).Text
