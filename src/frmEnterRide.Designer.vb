@@ -788,7 +788,6 @@ Partial Class frmEnterRide
         '
         'btnOK
         '
-        Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOK.Location = New System.Drawing.Point(190, 543)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(97, 32)

@@ -251,9 +251,6 @@ Public Class frmEnterRide
 
         If Len(Trim(sError)) > 0 Then
             eMess(sError)
-            ' btnOK closes the form with OK by default, so None keeps the form open for
-            ' correction instead of closing it with the ride unsaved.
-            Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
 
@@ -351,7 +348,8 @@ Public Class frmEnterRide
         cmd.Parameters.AddRange(sqlParams.ToArray)
         cmd.ExecuteNonQuery()
         conn.Close()
-        Me.Close()
+        ' Only a saved ride closes the form with OK; a refused one leaves it open for correction.
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub AddParam(ByVal value As Object)

@@ -409,7 +409,6 @@ Partial Class frmEnterTrainer
         '
         'btnOK
         '
-        Me.btnOK.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOK.Location = New System.Drawing.Point(189, 288)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(97, 32)

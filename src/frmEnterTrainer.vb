@@ -206,7 +206,7 @@ Public Class frmEnterTrainer
 
         If Len(Trim(MSG)) > 0 Then
             eMess(MSG)
-            ' btnOK closes the form with OK by default, so None keeps the form open for
+            ' The form closes with OK only once the session is saved, so it stays open for
             ' correction.
             Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
@@ -290,7 +290,7 @@ Public Class frmEnterTrainer
         cmSave.ExecuteNonQuery()
         cn.Close()
 
-        Me.Close()
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub MakeSQL_Strings(ByVal val As String,

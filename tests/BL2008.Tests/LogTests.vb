@@ -10,7 +10,7 @@ Public Class LogTests
         Dim start As frmStart = StartWithEveryOption()
         Dim log As New frmBrowseRoad
         log.Show()
-        Dim refused As New List(Of DialogResult), offered As Dictionary(Of String, String()) = Nothing
+        Dim closed As New List(Of Boolean), offered As Dictionary(Of String, String()) = Nothing
         Dim loaded As Dictionary(Of String, String) = Nothing
         Using d As New DialogDriver
             ' The first ride fills every box; 30 miles in 1:30:00 is 20 an hour.
@@ -23,19 +23,20 @@ Public Class LogTests
             ' its pick lists offer the first ride's words.
             Enter(d, "Enter a Road Ride", #5/8/2024#, Boxes("txtDistance", "24", "txtMM", "30", "cmbPurpose", "Training"),
                   Sub(f)
-                      Dim r As frmEnterRide = DirectCast(f, frmEnterRide)
+                      Dim r As frmEnterRide = DirectCast(f, frmEnterRide), bClosed As Boolean
+                      AddHandler r.FormClosed, Sub() bClosed = True
                       offered = PickLists.ToDictionary(Function(s) s, Function(s) DirectCast(Find(r, s), ComboBox).Items.Cast(Of Object).Select(Function(o) o.ToString()).ToArray())
                       r.txtDistance.Text = "24"
                       r.btnOK.PerformClick()
-                      refused.Add(r.DialogResult)
+                      closed.Add(bClosed)
                       r.txtDistance.Text = ""
                       r.txtHH.Text = "1"
                       r.btnOK.PerformClick()
-                      refused.Add(r.DialogResult)
+                      closed.Add(bClosed)
                   End Sub)
             d.Answer("Problem", DialogResult.OK).Answer("Problem", DialogResult.OK)
             log.btnAdd.PerformClick()
-            Assert.Equal(New DialogResult() {DialogResult.None, DialogResult.None}, refused.ToArray())
+            Assert.Equal({False, False}, closed.ToArray())
             For Each s As String In PickLists
                 Assert.Contains(FirstRide(s), offered(s))
             Next
@@ -113,7 +114,7 @@ Public Class LogTests
             "txtDistance", "15", "txtHH", "0", "txtMM", "45", "txtSS", "0", "cmbPurpose", "Recovery",
             "cmbHealth", "Good", "cmbEffort", "Easy", "txtHRAvg", "120", "txtHRMax", "150",
             "txtHR90", "5", "txtHR80", "20", "txtHRlt80", "75", "txtCalories", "450", "txtNotes", "Rollers")
-        Dim refused As DialogResult, offered As String() = Nothing, loaded As Dictionary(Of String, String) = Nothing
+        Dim closed As Boolean, offered As String() = Nothing, loaded As Dictionary(Of String, String) = Nothing
         Using d As New DialogDriver
             ' 15 miles in 45 minutes is 20 an hour.
             Enter(d, "Add/Edit Trainer Session", #3/1/2024#, first)
@@ -124,15 +125,16 @@ Public Class LogTests
             ' Refused with no time; the pick lists offer the first session's words.
             Enter(d, "Add/Edit Trainer Session", #3/8/2024#, Boxes("txtMM", "30", "cmbPurpose", "Recovery"),
                   Sub(f)
-                      Dim t As frmEnterTrainer = DirectCast(f, frmEnterTrainer)
+                      Dim t As frmEnterTrainer = DirectCast(f, frmEnterTrainer), bClosed As Boolean
+                      AddHandler t.FormClosed, Sub() bClosed = True
                       offered = {t.cmbPurpose, t.cmbHealth, t.cmbEffort}.SelectMany(Function(c) c.Items.Cast(Of Object)).Select(Function(o) o.ToString()).ToArray()
                       t.txtDistance.Text = "10"
                       t.btnOK.PerformClick()
-                      refused = t.DialogResult
+                      closed = bClosed
                   End Sub)
             d.Answer("Problem", DialogResult.OK)
             log.btnAdd.PerformClick()
-            Assert.Equal(DialogResult.None, refused)
+            Assert.False(closed)
             Assert.Equal({"Recovery", "Good", "Easy"}, {"Recovery", "Good", "Easy"}.Intersect(offered))
             Assert.Equal(20.0, Sql("SELECT AvgSpeed FROM trainers WHERE RideDate = '2024-03-08 00:00:00'"))
 
