@@ -76,8 +76,11 @@ Public Class frmMilesByYear1
         Dim aMiles As New ArrayList
         Dim i As Integer
         Do While rs.Read
-            aYears.Add(rs.Item("RideYear").ToString)
-            aMiles.Add(rs.Item("sumOfDistance").ToString)
+            ' Only the years from the Start Year to the End Year are reported.
+            If CInt(rs.Item("RideYear")) >= CInt(cmbStart.Text) And CInt(rs.Item("RideYear")) <= CInt(cmbEnd.Text) Then
+                aYears.Add(rs.Item("RideYear").ToString)
+                aMiles.Add(rs.Item("sumOfDistance").ToString)
+            End If
         Loop
         rs.Close()
         ' An empty result stops here, so the days step below always has at least one year.
@@ -107,10 +110,10 @@ Public Class frmMilesByYear1
         'now, cycle through - aYears should be sorted
         Do While rs.Read
             ' BinarySearch needs aYears ascending, which ORDER BY gives; four-digit year strings
-            ' sort like numbers. Each date's year is in aYears because both queries use the same
-            ' table and filter.
+            ' sort like numbers. A date of a year outside the chosen ones is not found, and
+            ' passed over.
             i = aYears.BinarySearch(Year(rs!rideDate).ToString)
-            aDays(i) += 1
+            If i >= 0 Then aDays(i) += 1
         Loop
         rs.Close()
         conn.Close()

@@ -160,9 +160,10 @@ Public Class ReportTests
         Ride("tblLogRoad", "2023-05-01", 5, "00:20:00", 15)
         Ride("tblLogRoad", "2023-06-01", 20, "01:00:00", 20, "Fun")
         Ride("tblLogRoad", "2024-04-02", 7.6, "00:30:00", 15.2)
+        Ride("tblLogRoad", "2025-01-03", 10, "00:30:00", 20)
         frm.btnRoadMilage.PerformClick()
         Dim y1 As frmMilesByYear1 = Application.OpenForms.OfType(Of frmMilesByYear1).Single()
-        Assert.Equal({"2023", "2024"}, y1.cmbStart.Items.Cast(Of String))
+        Assert.Equal({"2023", "2024", "2025"}, y1.cmbStart.Items.Cast(Of String))
         Assert.Equal({"No Filter", "Commute", "Fun"}, y1.cmbFilter.Items.Cast(Of String))
         Dim aAll, aCommute As New List(Of String)
         Dim iPoints As Integer
@@ -172,8 +173,12 @@ Public Class ReportTests
                                           aAll = DirectCast(f, frmMilesbyYear2).lbText.Items.Cast(Of String).ToList()
                                           f.DialogResult = DialogResult.OK
                                       End Sub)
+            ' 2023 to 2024, then 2024 to 2025: the other year is left out.
+            y1.cmbEnd.SelectedItem = "2024"
             y1.btnOK.PerformClick()
             y1.cmbFilter.SelectedItem = "Commute"
+            y1.cmbStart.SelectedItem = "2024"
+            y1.cmbEnd.SelectedItem = "2025"
             d.Answer("Miles by Year", Sub(f)
                                           Dim y2 As frmMilesbyYear2 = DirectCast(f, frmMilesbyYear2)
                                           aCommute = y2.lbText.Items.Cast(Of String).ToList()
@@ -192,7 +197,7 @@ Public Class ReportTests
         End Using
         ' Newest year first; two rides on one day are one riding day.
         Assert.Equal({"Road Bike Miles by Year (No Filter)", " ", "2024   " & RSet("8 Miles", 12) & " - 1 days", "2023   " & RSet("35 Miles", 12) & " - 2 days"}, aAll)
-        Assert.Equal({"Road Bike Miles by Year (Commute)", " ", "2024   " & RSet("8 Miles", 12) & " - 1 days", "2023   " & RSet("15 Miles", 12) & " - 1 days"}, aCommute)
+        Assert.Equal({"Road Bike Miles by Year (Commute)", " ", "2025   " & RSet("10 Miles", 12) & " - 1 days", "2024   " & RSet("8 Miles", 12) & " - 1 days"}, aCommute)
         Assert.Equal(2, iPoints)
         Assert.True(bText)
         y1.Close()
