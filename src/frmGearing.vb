@@ -352,10 +352,10 @@ Public Class frmGearing
 
         gearInches = CSng(Zero(nCW, nCog) * ws)
 
-        ' When Imperial is off, the value is multiplied by 3.1415 * 0.01. For example, 60 becomes
-        ' 1.88.
+        ' When Imperial is off, gear inches become metres of development (times 0.0254 and pi),
+        ' as in frmComputeGearInches. For example, 60 becomes 4.79.
         If frmStart.cOptions.Imperial = False Then
-            gearInches = gearInches * 3.1415 * 0.01
+            gearInches = gearInches * 0.0254 * 3.1415
         End If
 
         If gearInches > 0 Then

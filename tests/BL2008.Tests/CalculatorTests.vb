@@ -141,6 +141,19 @@ Public Class CalculatorTests
     End Sub
 
     <Fact>
+    Public Sub GearingInMetricShowsMetresOfDevelopment()
+        NewDatabase()
+        Using frm As frmGearing = Open(Of frmGearing)(False)
+            frm.txtWheelSize.Text = "700"
+            frm.txtCR1.Text = "53"
+            frm.txtCog1.Text = "11"
+            frm.btnCompute.PerformClick()
+            ' As Compute Gear Inches shows for 53/11 on a 700 mm wheel.
+            Assert.Equal("10.8", frm.lbl1_1.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HeartRateZonesFollowTheChosenFormula()
         Dim sDir As String = NewDatabase()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MaxHR.rtf"), Path.Combine(sDir, "MaxHR.rtf"))
