@@ -219,11 +219,13 @@ Public Class frmPrintWrapper
 
 
         lineHeightInPixel = CInt(pDocumentPaperSize / printFont.Height)
-        printRectangle = New RectangleF(pDocumentMarginLeft, pDocumentMarginTop, pDocumentPaperWidth, pDocumentPaperSize)
+        ' The page is drawn in points, so that text lands where it is measured on every printer;
+        ' 0.72 turns the hundredths of an inch above into points.
+        e.Graphics.PageUnit = GraphicsUnit.Point
+        printRectangle = New RectangleF(pDocumentMarginLeft * 0.72F, pDocumentMarginTop * 0.72F, pDocumentPaperWidth * 0.72F, pDocumentPaperSize * 0.72F)
         strFormat = New StringFormat(StringFormatFlags.LineLimit)
         e.Graphics.MeasureString(t2p, printFont, _
-            New SizeF(pDocumentPaperWidth, _
-            pDocumentPaperSize), strFormat, _
+            printRectangle.Size, strFormat, _
             charsFittedOnPage, linesFilled)
 
         e.Graphics.DrawString(t2p, _

@@ -54,8 +54,8 @@ Public Class EntryDialogTests
         For i As Integer = 0 To 2
             Dim rides As Integer() = Regex.Matches(jobs(i)(0), "(\d+)\.00 +01:00:00").Cast(Of Match).Select(Function(m) CInt(m.Groups(1).Value)).ToArray()
             Assert.StartsWith(" Ride Date", jobs(i)(0))
-            Assert.Equal(firstRide(i), rides.First())
-            Assert.InRange(rides.Last(), firstRide(i), firstRide(i) + 56)
+            ' Every ride line of the page lands on its sheets, the first and the last included.
+            Assert.Equal(Enumerable.Range(firstRide(i), Math.Min(57, 116 - firstRide(i))), rides)
             Dim size As Match = Regex.Match(jobs(i)(1), "Page size: +([\d.]+) x ([\d.]+)")
             Assert.True(CDbl(size.Groups(1).Value) > CDbl(size.Groups(2).Value), "a landscape sheet: " & size.Value)
             Assert.Matches("Pages: +" & If(i < 2, 2, 1), jobs(i)(1))
