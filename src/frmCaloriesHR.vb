@@ -76,9 +76,9 @@ Public Class frmCaloriesHR
         If frmStart.cOptions.Imperial = True Then
             lblFat.Text = FormatNumber(((dCalPerMin * lTime) / 3500), 2)      '-- imperial
         Else
-            ' 1587.57 is 3500 calories per pound times 0.453592, which gives calories per kilogram
-            ' of fat.
-            lblFat.Text = FormatNumber(((dCalPerMin * lTime) / 1587.57), 2)   '-- metric
+            ' 3500 calories per pound divided by 0.453592 kilograms per pound gives calories per
+            ' kilogram of fat, about 7716.
+            lblFat.Text = FormatNumber(((dCalPerMin * lTime) / (3500 / 0.453592)), 2)   '-- metric
         End If
 
         '-- Find the Max HR

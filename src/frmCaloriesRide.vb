@@ -40,8 +40,8 @@ Public Class frmCaloriesRide
         If frmStart.cOptions.Imperial Then
             lblFat.Text = FormatNumber(lCaloriesBurned / 3500, 2) & " lb"
         Else
-            ' 3500 per pound divided by about 2.2046 pounds per kilogram.
-            lblFat.Text = FormatNumber(lCaloriesBurned / 1587.57, 2) & " kg"
+            ' 3500 per pound times about 2.2046 pounds per kilogram.
+            lblFat.Text = FormatNumber(lCaloriesBurned / (3500 / 0.453592), 2) & " kg"
         End If
 
     End Sub

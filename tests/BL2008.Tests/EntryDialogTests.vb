@@ -136,6 +136,36 @@ Public Class EntryDialogTests
     End Sub
 
     ''' <summary>
+    ''' In metric the fat burned is in kilograms, at 3500 calories a pound: 911 calories (male,
+    ''' 40, 80 kg, an hour at 150) and 673 (the ride above).
+    ''' </summary>
+    <Fact>
+    Public Sub CaloriesInMetricBurnFatInKilograms()
+        StartForm().cOptions.Imperial = False
+        Using c As New frmCaloriesHR
+            c.Show()
+            c.cmbGender.Text = "Male"
+            c.txtHH.Text = "1"
+            c.txtAvgHR.Text = "150"
+            c.txtAge.Text = "40"
+            c.txtWeight.Text = "80"
+            c.btnCompute.PerformClick()
+            Assert.Equal("911", c.lblCalTotal.Text)
+            Assert.Equal("0.12", c.lblFat.Text)
+        End Using
+        Using c As New frmCaloriesRide
+            c.Show()
+            c.txtTime.Text = "60"
+            c.txtDistance.Text = "15"
+            c.txtAvgSpeed.Text = "15"
+            c.txtWeight.Text = "170"
+            c.txtBikeWeight.Text = "30"
+            c.btnCompute.PerformClick()
+            Assert.Equal("0.09 kg", c.lblFat.Text)
+        End Using
+    End Sub
+
+    ''' <summary>
     ''' A quarter of the time over 90% and half between 80% and 90%. The trainer keeps the zone
     ''' times with the session and shows them again when it is edited.
     ''' </summary>
