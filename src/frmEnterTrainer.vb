@@ -206,9 +206,6 @@ Public Class frmEnterTrainer
 
         If Len(Trim(MSG)) > 0 Then
             eMess(MSG)
-            ' The form closes with OK only once the session is saved, so it stays open for
-            ' correction.
-            Me.DialogResult = Windows.Forms.DialogResult.None
             Exit Sub
         End If
 
