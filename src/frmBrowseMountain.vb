@@ -232,10 +232,10 @@ Public Class frmBrowseMountain
     Private Sub btnFilterEntries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterEntries.Click
 
         Dim frm As New frmSelect2Dates
-        frm.ShowDialog()
+        If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Both ends of the range are inclusive.
-        TblLogMountainBindingSource.Filter = "rideDate >= #" & frm.dpBeginDate.Value.ToString & "# and rideDate <= #" & frm.dpEndDate.Value.ToString & "#"
+        TblLogMountainBindingSource.Filter = "rideDate >= #" & frm.dpBeginDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "# and rideDate <= #" & frm.dpEndDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "#"
     End Sub
 
     Private Sub btnRemoveFilter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveFilter.Click

@@ -22,10 +22,10 @@ Public Class frmBrowsePersonal
     Private Sub btnFilterEntries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterEntries.Click
 
         Dim x As New frmSelect2Dates
-        x.ShowDialog()
+        If x.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Both ends are inclusive. The picker values are read before Close.
-        Me.PersonalBindingSource.Filter = "enterDate >= #" & x.dpBeginDate.Value.ToString & "# and enterDate <= #" & x.dpEndDate.Value.ToString & "#"
+        Me.PersonalBindingSource.Filter = "enterDate >= #" & x.dpBeginDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "# and enterDate <= #" & x.dpEndDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "#"
 
         x.Close()
 

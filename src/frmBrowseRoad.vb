@@ -190,10 +190,10 @@ Public Class frmBrowseRoad
 
         frm = New frmSelect2Dates
         ' ShowDialog only hides the form, so the date pickers can still be read after it returns.
-        frm.ShowDialog()
+        If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         '  get start&end dates , build filter string to apply to the binding source
-        Me.TblLogRoadBindingSource.Filter = "rideDate >= #" + frm.dpBeginDate.Value.ToString + "# and rideDate <= #" + frm.dpEndDate.Value.ToString + "#"
+        Me.TblLogRoadBindingSource.Filter = "rideDate >= #" + frm.dpBeginDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) + "# and rideDate <= #" + frm.dpEndDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) + "#"
         frm.Close()
 
     End Sub

@@ -102,10 +102,10 @@ Public Class frmBrowseTrainer
 
     Private Sub btnFilterEntries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterEntries.Click
         Dim frmFltr As New frmSelect2Dates
-        frmFltr.ShowDialog()
-        ' Both bounds are inclusive. The dates go into the expression as #...# literals built from
-        ' Date.ToString.
-        Me.TrainersBindingSource.Filter = "rideDate >= #" & frmFltr.dpBeginDate.Value.ToString & "# and rideDate <= #" & frmFltr.dpEndDate.Value.ToString & "#"
+        If frmFltr.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' Both bounds are inclusive. The dates go into the expression as #...# literals, which are
+        ' read month first whatever the regional settings.
+        Me.TrainersBindingSource.Filter = "rideDate >= #" & frmFltr.dpBeginDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "# and rideDate <= #" & frmFltr.dpEndDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "#"
         frmFltr.Close()
     End Sub
 

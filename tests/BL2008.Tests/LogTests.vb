@@ -275,16 +275,23 @@ Friend Module LogSupport
 
     ''' <summary>
     ''' Filters the log to the dates from first to last, which hold one of its two entries, then
-    ''' removes the filter, answering frmSelect2Dates with the two dates.
+    ''' removes the filter, answering frmSelect2Dates with the two dates. The filter is set with
+    ''' day-first dates (en-GB), as Windows' regional settings may give.
     ''' </summary>
     Friend Sub FilterToOneOfTwo(ByVal d As DialogDriver, ByVal grid As DataGridView, ByVal btnFilter As ToolStripItem, ByVal btnRemove As ToolStripItem, ByVal first As Date, ByVal last As Date)
+        Dim culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
         d.Answer("Select Two Dates", Sub(f)
                                          Dim s As frmSelect2Dates = DirectCast(f, frmSelect2Dates)
                                          s.dpBeginDate.Value = first
                                          s.dpEndDate.Value = last
                                          s.btnOK.PerformClick()
                                      End Sub)
-        btnFilter.PerformClick()
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+            btnFilter.PerformClick()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
         Assert.Equal(1, grid.RowCount)
         btnRemove.PerformClick()
         Assert.Equal(2, grid.RowCount)
