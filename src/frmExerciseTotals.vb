@@ -68,9 +68,9 @@ Public Class frmExerciseTotals
         sOddSQL &= "HAVING RideDate>=? And RideDate<=? "
         sOddSQL &= "ORDER BY RideDate "
 
-        ' Same-week dates give a DateDiff of 0 and an iWeeks of 2. Adding 2 rather than 1 leaves
-        ' one week slot past the span.
-        Dim iWeeks As Integer = CInt(DateDiff(DateInterval.WeekOfYear, dBegin, dEnd, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) + 2)
+        ' Same-week dates give a DateDiff of 0 and an iWeeks of 1, so each week of the span has a
+        ' slot and none lies past it.
+        Dim iWeeks As Integer = CInt(DateDiff(DateInterval.WeekOfYear, dBegin, dEnd, FirstDayOfWeek.Sunday, FirstWeekOfYear.Jan1) + 1)
         Dim dtBOW(iWeeks - 1), dtEOW(iWeeks - 1) As Date   'array for beginning and ending days for each week
 
         dtBOW(0) = dBegin

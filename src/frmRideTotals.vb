@@ -71,14 +71,13 @@ Public Class frmRideTotals
 
         '4 display totals
         Dim sTime As String
-        ' Riding time is total distance divided by the mean of the ride averages, e.g. 60.5 over
-        ' 40 gives 1.5125 hours.
-        dRideTime = dDistance / dAvgSp
-        Hrs = Int(dRideTime)
-        mins = Int((dRideTime - Hrs) * 60)
-        ' Whole seconds left after hours and minutes: 1.5125 hours gives 1, 30 and 45, shown as
+        ' Riding time is the sum of the ride times, in seconds, e.g. 1:00:00 and 0:30:45 give 5445.
+        dRideTime = (Hrs * 3600) + (mins * 60) + secs
+        Hrs = Int(dRideTime / 3600)
+        mins = Int((dRideTime - (Hrs * 3600)) / 60)
+        ' Whole seconds left after hours and minutes: 5445 seconds gives 1, 30 and 45, shown as
         ' 1:30:45.
-        secs = Int((dRideTime * 3600) - (Hrs * 3600) - (mins * 60))
+        secs = dRideTime - (Hrs * 3600) - (mins * 60)
         sTime = FormatNumber(Hrs, 0) + ":"
         sTime += Format(mins, "00") + ":"
         sTime += Format(secs, "00")

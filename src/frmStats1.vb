@@ -30,6 +30,11 @@ Public Class frmStats1
             ' For 1 Jan to 31 Mar DateDiff gives 2 months, so three periods.
             nNum = DateDiff(DateInterval.Month, dBDate, dEDate) + 1
         End If
+        ' A begin date in a later week or month than the end date leaves no period to chart.
+        If nNum < 1 Then
+            eMess("Your end date is earlier than the begin date.  Please correct")
+            Exit Sub
+        End If
         ReDim aBDate(nNum - 1), aEDate(nNum - 1)
         aBDate(0) = dBDate
         aEDate(0) = IIf(rbWeek.Checked, clsDates.LDOW(dBDate), clsDates.LDOM(dBDate))

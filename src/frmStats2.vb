@@ -88,6 +88,7 @@ Public Class frmStats2
         If iCtr = 0 Then
             eMess("Nothing found between the selected dates")
             Me.Close()
+            Exit Sub
         End If
 
         For i = 0 To aBDate.Count - 1

@@ -55,8 +55,8 @@ Public Class ReportTests
         t.dtFrom.Value = #3/4/2024#
         t.dtTo.Value = #3/6/2024#
         t.btnOK.PerformClick()
-        ' Two rides on one day make one day; the time is the distance over the mean speed.
-        Assert.Equal({"42.00", "17.00", "2", "2:28:14"}, {t.lblDistance.Text, t.lblAvgSp.Text, t.lblDays.Text, t.lblTime.Text})
+        ' Two rides on one day make one day; the time is the sum of the ride times.
+        Assert.Equal({"42.00", "17.00", "2", "2:25:00"}, {t.lblDistance.Text, t.lblAvgSp.Text, t.lblDays.Text, t.lblTime.Text})
         t.dtFrom.Value = #3/7/2024#
         Dim sMessage As String = ""
         Using d As New DialogDriver
@@ -136,6 +136,10 @@ Public Class ReportTests
         Dim sTitle As String = ""
         Dim aLines As New List(Of String)
         Using d As New DialogDriver
+            ' A begin date in a later month than the end date is refused.
+            ChartData(d, Function(s1) s1.rbMonth, #3/1/2024#, #2/10/2024#)
+            d.Answer("Problem", DialogResult.OK)
+            frm.btnOffRoadGraph.PerformClick()
             ChartData(d, Function(s1) s1.rbMonth, #1/15/2024#, #2/10/2024#)
             d.Answer("Chart Your Rides", Sub(f)
                                              Dim s2 As frmStats2 = DirectCast(f, frmStats2)
