@@ -19,6 +19,7 @@ Public Class frmBrowseRoutes
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         Dim dgR As DataGridViewRow
 
+        If dgvRoutes.CurrentRow Is Nothing Then Exit Sub
         btnPushed = "select"
         dgR = dgvRoutes.CurrentRow
 

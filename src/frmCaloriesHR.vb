@@ -60,7 +60,7 @@ Public Class frmCaloriesHR
         Else
             '-- female
             dCalPerMin = (-20.4022 + (0.4472 * CInt(txtAvgHR.Text.ToString)) _
-                       + (0.1263 * dWeight) + (0.074 * CInt(txtAge.Text.ToString))) / 4.184
+                       - (0.1263 * dWeight) + (0.074 * CInt(txtAge.Text.ToString))) / 4.184
         End If
 
         '-- display calories per minute

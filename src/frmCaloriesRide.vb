@@ -2,14 +2,14 @@ Public Class frmCaloriesRide
     Public lCaloriesBurned As Long = 0
 
     ''' <summary>
-    ''' Whitespace-only boxes count as empty. Numbers are not checked, so non-numeric text still
-    ''' fails later in the conversions.
+    ''' Blank or non-numeric boxes count as empty, and so does a zero speed, which the ride time
+    ''' is divided by.
     ''' </summary>
     Private Function AllFilled() As Boolean
         Dim bRetVal As Boolean = False
-        If Len(Trim(txtAvgSpeed.Text)) > 0 AndAlso Len(Trim(txtBikeWeight.Text)) > 0 AndAlso _
-        Len(Trim(txtWeight.Text)) > 0 AndAlso Len(Trim(txtDistance.Text)) > 0 AndAlso _
-        Len(Trim(txtTime.Text)) > 0 Then
+        If IsNumeric(txtAvgSpeed.Text) AndAlso IsNumeric(txtBikeWeight.Text) AndAlso _
+        IsNumeric(txtWeight.Text) AndAlso IsNumeric(txtDistance.Text) AndAlso _
+        IsNumeric(txtTime.Text) AndAlso CDbl(txtAvgSpeed.Text) <> 0 Then
             bRetVal = True
         End If
         AllFilled = bRetVal
@@ -26,8 +26,7 @@ Public Class frmCaloriesRide
             Exit Sub
         End If
 
-        ' Ride minutes from distance and speed, e.g. 15 * 60 / 15 = 60. A zero speed makes this
-        ' infinite.
+        ' Ride minutes from distance and speed, e.g. 15 * 60 / 15 = 60.
         Dim dHours As Double = CType(CType(txtDistance.Text.ToString, Double) * 60 / CType(txtAvgSpeed.Text.ToString, Double), Double)
         ' Rate per minute per pound rises exponentially with speed, e.g. at 15: 0.01418 * e^1.38 -
         ' 0.0003 ≈ 0.0561.

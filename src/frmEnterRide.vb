@@ -444,9 +444,8 @@ Public Class frmEnterRide
             frmCr.txtDistance.Text = txtDistance.Text
             frmCr.txtAvgSpeed.Text = txtAvgSp.Text
             frmCr.ShowDialog()
-            ' The calories box is always overwritten with whatever value the dialog holds when it
-            ' closes.
-            txtCalories.Text = FormatNumber(frmCr.lCaloriesBurned.ToString, 0)
+            ' Closed without a compute, the dialog holds 0 and the calories box keeps what it had.
+            If frmCr.lCaloriesBurned > 0 Then txtCalories.Text = FormatNumber(frmCr.lCaloriesBurned.ToString, 0)
             frmCr.Close()
         Else
             Dim frmCA As New frmCaloriesHR()
@@ -456,7 +455,7 @@ Public Class frmEnterRide
             frmCA.cmbGender.Text = frmStart.cOptions.Gender
             frmCA.txtAvgHR.Text = txtHRAvg.Text
             frmCA.ShowDialog()
-            txtCalories.Text = FormatNumber(frmCA.lCaloriesBurned.ToString, 0)
+            If frmCA.lCaloriesBurned > 0 Then txtCalories.Text = FormatNumber(frmCA.lCaloriesBurned.ToString, 0)
             frmCA.Close()
         End If
     End Sub

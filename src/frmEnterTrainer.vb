@@ -177,7 +177,8 @@ Public Class frmEnterTrainer
         calPopup.txtAvgHR.Text = txtHRAvg.Text
         calPopup.ShowDialog()
 
-        txtCalories.Text = FormatNumber(calPopup.lCaloriesBurned.ToString, 0)
+        ' Closed without a compute, the popup holds 0 and the box keeps what it had.
+        If calPopup.lCaloriesBurned > 0 Then txtCalories.Text = FormatNumber(calPopup.lCaloriesBurned.ToString, 0)
 
         calPopup.Close()
     End Sub

@@ -94,6 +94,12 @@ Public Class EntryDialogTests
             ride.btnCalories.PerformClick()
             d.Answer("Calories Burned Based on Average Heart Rate", answer)
             trainer.btnCalories.PerformClick()
+            ' Closed again with no compute, the popup leaves the calories as they were.
+            d.Answer("Which Method to Compute Calories", Sub(f) DirectCast(f, frmWhichCalories).btnAvgHR.PerformClick())
+            d.Answer("Calories Burned Based on Average Heart Rate", Sub(f) DirectCast(f, frmCaloriesHR).btnDone.PerformClick())
+            ride.btnCalories.PerformClick()
+            d.Answer("Calories Burned Based on Average Heart Rate", Sub(f) DirectCast(f, frmCaloriesHR).btnDone.PerformClick())
+            trainer.btnCalories.PerformClick()
             Assert.Equal(0, d.Pending)
         End Using
         Assert.Equal({"1 00 00 Male 150", "00 45 00 Male 150"}, shown)
@@ -152,6 +158,10 @@ Public Class EntryDialogTests
             c.btnCompute.PerformClick()
             Assert.Equal("911", c.lblCalTotal.Text)
             Assert.Equal("0.12", c.lblFat.Text)
+            ' A woman's weight lowers the rate: (-20.4022 + 67.08 - 10.104 + 2.96) / 4.184.
+            c.cmbGender.Text = "Female"
+            c.btnCompute.PerformClick()
+            Assert.Equal("9.449", c.lblCalMin.Text)
         End Using
         Using c As New frmCaloriesRide
             c.Show()
@@ -162,6 +172,13 @@ Public Class EntryDialogTests
             c.txtBikeWeight.Text = "30"
             c.btnCompute.PerformClick()
             Assert.Equal("0.09 kg", c.lblFat.Text)
+            ' A zero speed, which the ride time is divided by, counts as missing.
+            c.txtAvgSpeed.Text = "0"
+            Using d As New DialogDriver
+                d.Answer("Problem", DialogResult.OK)
+                c.btnCompute.PerformClick()
+                Assert.Equal(0, d.Pending)
+            End Using
         End Using
     End Sub
 
@@ -233,6 +250,8 @@ Public Class EntryDialogTests
         Using d As New DialogDriver
             d.Answer("Browse Saved Routes", Sub(f)
                                                 Dim b As frmBrowseRoutes = DirectCast(f, frmBrowseRoutes)
+                                                ' Select with no routes yet selects nothing.
+                                                b.btnSelect.PerformClick()
                                                 b.btnAdd.PerformClick()
                                                 b.btnEdit.PerformClick()
                                                 b.btnSelect.PerformClick()
