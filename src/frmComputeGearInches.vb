@@ -7,17 +7,17 @@ Public Class frmComputeGearInches
     Private Sub btnCompute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompute.Click
         Dim iW As Integer
         'We check to see if the user wants to enter this value in inches or mm
-        If Len(Trim(txtWheel.Text)) = 0 Then
+        If Not IsNumeric(txtWheel.Text) Then
             eMess("Please provide a wheel size")
             Exit Sub
         End If
 
-        If Len(Trim(txtFront.Text)) = 0 Then
+        If Not IsNumeric(txtFront.Text) Then
             eMess("Please provide the front chainring size")
             Exit Sub
         End If
 
-        If Len(Trim(txtRear.Text)) = 0 Then
+        If Not IsNumeric(txtRear.Text) OrElse CDbl(txtRear.Text) = 0 Then
             eMess("Please provide the rear cog size")
             Exit Sub
         End If
@@ -33,10 +33,10 @@ Public Class frmComputeGearInches
             lbl2.Text = "Yards of Developement"
             ' Gear inches times 0.0254 gives metres, times pi the distance per pedal turn;
             ' 1.0936133 turns metres into yards.
-            lblMD.Text = FormatNumber(CInt(lblGI.Text) * 0.0254 * 3.1415 * 1.0936133, 1)
+            lblMD.Text = FormatNumber(CDbl(lblGI.Text) * 0.0254 * 3.1415 * 1.0936133, 1)
         Else
             lbl2.Text = "Meters of Developement"
-            lblMD.Text = FormatNumber(CInt(lblGI.Text) * 0.0254 * 3.1415, 1)
+            lblMD.Text = FormatNumber(CDbl(lblGI.Text) * 0.0254 * 3.1415, 1)
         End If
         gbox.Visible = True
     End Sub

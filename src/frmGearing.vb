@@ -53,10 +53,12 @@ Public Class frmGearing
         myConnection.Open()
 
 
-        ' Save is a delete followed by an insert. The number of rows deleted tells us whether this
-        ' name already existed.
+        ' Save is a delete followed by an insert, in one transaction, so a refused insert leaves the
+        ' stored bike as it was. The number of rows deleted tells us whether this name already
+        ' existed.
         sql = "DELETE * FROM tblBikes WHERE bike = ?"
         myCommand = New OleDbCommand(sql, myConnection)
+        myCommand.Transaction = myConnection.BeginTransaction()
         myCommand.Parameters.AddWithValue("bike", Me.cmbBike.Text)
         bikeFound = myCommand.ExecuteNonQuery
 
@@ -150,6 +152,7 @@ Public Class frmGearing
 
         Try
             myCommand.ExecuteNonQuery()
+            myCommand.Transaction.Commit()
             MessageBox.Show("Bicycle: " & Me.cmbBike.Text & " " & _
                             "successfully saved", "Success", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
@@ -161,6 +164,7 @@ Public Class frmGearing
             End If
 
         Catch ex As Exception
+            myCommand.Transaction.Rollback()
             Call eMess("Error saving bicycle")
 
         End Try
@@ -259,7 +263,7 @@ Public Class frmGearing
         bikeReader.Close()
     End Sub
     Private Sub ComputeInches()
-        If Len(txtWheelSize.Text) = 0 Then
+        If Not IsNumeric(txtWheelSize.Text) Then
             MsgBox("Please provide the wheel size", MsgBoxStyle.Critical, "Error")
             txtWheelSize.Focus()
             Return

@@ -2,8 +2,8 @@ Public Class frmHRZoneCalculator
 
     Private Sub frmHRZoneCalculator_Load(ByVal eSender As System.Object, ByVal eArgs As System.EventArgs) Handles MyBase.Load
         Me.cmbGender.Text = frmStart.cOptions.Gender
-        ' The path is relative, so it resolves against the current working directory.
-        RichTextBox1.LoadFile("MaxHR.rtf")
+        ' The notes lie in the program folder, wherever the program was started from.
+        RichTextBox1.LoadFile(IO.Path.Combine(Application.StartupPath, "MaxHR.rtf"))
         RichTextBox1.Visible = False
     End Sub
     Private Sub btnDone_Click(ByVal eSender As System.Object, ByVal eArgs As System.EventArgs) Handles btnDone.Click
@@ -45,6 +45,7 @@ Public Class frmHRZoneCalculator
         ' label means Calculate has not run yet, so zones are left blank. Each switch raises
         ' CheckedChanged twice (old and new button), which recomputes twice with the same result.
         If Len(Trim(Me.lblMHR1.Text)) < 1 Then Return
+        If Not AOK() Then Return
         If Me.rbGeneral.Checked Then
             FillInZones(Me.lblMHR1.Text)
         ElseIf Me.rbLM.Checked Then
@@ -56,7 +57,7 @@ Public Class frmHRZoneCalculator
         ElseIf Me.rbUK.Checked Then
             FillInZones(Me.lblMHR5.Text)
         ElseIf Me.rbManual.Checked Then
-            If Len(Trim(Me.txtMHRManual.Text)) = 0 Then
+            If Not IsNumeric(Me.txtMHRManual.Text) Then
                 eMess("You must enter your Max Heart Rate manually to proceed")
                 Return
             End If
@@ -91,13 +92,14 @@ Public Class frmHRZoneCalculator
         Me.lblMax90High.Text = FormatNumber(dMax, 0)
     End Sub
     ''' <summary>
-    ''' Only blank fields are rejected; numbers are neither parsed nor range-checked here.
+    ''' Blank fields and ages or resting rates that are not numbers are rejected; numbers are not
+    ''' range-checked here.
     ''' </summary>
     Private Function AOK() As Boolean
         Dim MyE As String = ""
-        If Len(Trim(Me.txtAge.Text)) = 0 Then MyE &= "Age is missing" & vbCrLf
+        If Not IsNumeric(Me.txtAge.Text) Then MyE &= "Age is missing" & vbCrLf
         If Len(Trim(Me.cmbGender.Text)) = 0 Then MyE &= "Gender is missing" & vbCrLf
-        If Len(Trim(Me.txtRHR.Text)) = 0 Then MyE &= "Resting Heart Rate is missing"
+        If Not IsNumeric(Me.txtRHR.Text) Then MyE &= "Resting Heart Rate is missing"
         If Len(Trim(MyE)) > 0 Then
             eMess(MyE)
             Return False

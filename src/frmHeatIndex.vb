@@ -3,6 +3,10 @@ Public Class frmHeatIndex
     Private Sub btnCompute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCompute.Click
         '----------------------------------------------
         'perform a few checks
+        If Not IsNumeric(txtTemp.Text) Or Not IsNumeric(txtHum.Text) Then
+            eMess("Please enter the temperature and the relative humidity")
+            Exit Sub
+        End If
 
         If frmStart.cOptions.Imperial Then
             If txtTemp.Text < 80 Then eMess("Answer may not be valid with tempuratures less than 80 degrees farenheit")

@@ -100,7 +100,7 @@ Public Class frmRTD
                     txt1.Focus()
                     Exit Sub
                 End If
-                If Not IsNumeric(txt2.Text) Then
+                If Not IsNumeric(txt2.Text) OrElse CDbl(txt2.Text) = 0 Then
                     eMess("Please supply a speed")
                     txt2.Focus()
                     Exit Sub
@@ -129,12 +129,13 @@ Public Class frmRTD
         End Select
     End Sub
     Private Function GoodTime() As Boolean
-        ' Fails only when all three boxes are non-numeric. Blank boxes are then set to 0, so one
-        ' filled box, such as minutes only, is enough.
+        ' Fails when all three boxes are non-numeric. Blank boxes are then set to 0, so one filled
+        ' box, such as minutes only, is enough; a box left holding other text fails too.
         If Not IsNumeric(txtHH.Text) And Not IsNumeric(txtMM.Text) And Not IsNumeric(txtSS.Text) Then Return False
         If Len(Trim(txtHH.Text)) = 0 Then txtHH.Text = 0
         If Len(Trim(txtMM.Text)) = 0 Then txtMM.Text = 0
         If Len(Trim(txtSS.Text)) = 0 Then txtSS.Text = 0
+        If Not IsNumeric(txtHH.Text) Or Not IsNumeric(txtMM.Text) Or Not IsNumeric(txtSS.Text) Then Return False
         Return True
 
     End Function

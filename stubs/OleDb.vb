@@ -35,6 +35,10 @@ Namespace Global.System.Data.OleDb
             cn.Close()
         End Sub
 
+        Public Function BeginTransaction() As OleDbTransaction
+            Return New OleDbTransaction(cn.BeginTransaction())
+        End Function
+
         ''' <summary>
         ''' The file named by Data Source, read as Jet reads it: surrounding blanks and line ends
         ''' trimmed, |DataDirectory| resolved, backslashes taken as folder separators, and a relative
@@ -55,6 +59,7 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbCommand
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
@@ -110,6 +115,7 @@ Namespace Global.System.Data.OleDb
             sSQL = Text.RegularExpressions.Regex.Replace(sSQL, "(?i)\bYear\s*\(([^()]*)\)", "CAST(strftime('%Y', $1) AS INTEGER)")
 
             cmd = New Mono.Data.Sqlite.SqliteCommand(sSQL, Connection.cn)
+            If Transaction IsNot Nothing Then cmd.Transaction = Transaction.tr
             For Each p As OleDbParameter In Parameters
                 oValue = p.Value
                 If TypeOf oValue Is Date Then
@@ -120,6 +126,25 @@ Namespace Global.System.Data.OleDb
             Next
             Return cmd
         End Function
+    End Class
+
+    ''' <summary>
+    ''' The commands given it run as one: Commit keeps their changes, Rollback undoes them.
+    ''' </summary>
+    Public Class OleDbTransaction
+        Friend tr As Mono.Data.Sqlite.SqliteTransaction
+
+        Friend Sub New(ByVal transaction As Mono.Data.Sqlite.SqliteTransaction)
+            tr = transaction
+        End Sub
+
+        Public Sub Commit()
+            tr.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            tr.Rollback()
+        End Sub
     End Class
 
     Public Class OleDbDataReader

@@ -54,6 +54,14 @@ Public Class CalculatorTests
 
             frm.txt1.Text = ""
             ClickAnswering(frm.btnCompute, "Problem")
+            ' A time box holding other text than a number, and a zero speed, are asked for again.
+            frm.txt1.Text = "15"
+            frm.txtMM.Text = "3O"
+            ClickAnswering(frm.btnCompute, "Problem")
+            frm.btnTime.PerformClick()
+            frm.txt1.Text = "30"
+            frm.txt2.Text = "0"
+            ClickAnswering(frm.btnCompute, "Problem")
         End Using
     End Sub
 
@@ -115,6 +123,21 @@ Public Class CalculatorTests
             Assert.Equal(32L, Sql("SELECT Cog11 FROM tblBikes WHERE bike = ?", "Road"))
             Assert.Equal(1, frm.cmbBike.Items.Count)
 
+            ' A wheel size that is not a number is asked for again. A save that the database
+            ' refuses (as Jet refuses a blank for a number column; here a trigger does) leaves the
+            ' stored bike as it was.
+            frm.txtWheelSize.Text = "27in"
+            ClickAnswering(frm.btnCompute, "Error")
+            Sql("CREATE TRIGGER refuse BEFORE INSERT ON tblBikes WHEN NEW.WheelSize = '' BEGIN SELECT RAISE(ABORT, 'Data type mismatch'); END")
+            frm.txtWheelSize.Text = ""
+            Using d As New DialogDriver
+                d.Answer("Error", DialogResult.OK)
+                d.Answer("Problem", DialogResult.OK)
+                frm.btnSave.PerformClick()
+                Assert.Equal(0, d.Pending)
+            End Using
+            Assert.Equal(32L, Sql("SELECT Cog11 FROM tblBikes WHERE bike = ?", "Road"))
+
             Using d As New DialogDriver
                 d.Answer("Confirm", DialogResult.Yes)
                 d.Answer("Success", DialogResult.OK)
@@ -155,8 +178,10 @@ Public Class CalculatorTests
 
     <Fact>
     Public Sub HeartRateZonesFollowTheChosenFormula()
-        Dim sDir As String = NewDatabase()
-        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MaxHR.rtf"), Path.Combine(sDir, "MaxHR.rtf"))
+        ' The formula notes lie beside the running program, here the test runner, and the current
+        ' folder is another one, as when the program is started from a shortcut.
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "MaxHR.rtf"), Path.Combine(Application.StartupPath, "MaxHR.rtf"), True)
+        NewDatabase()
         Using frm As frmHRZoneCalculator = Open(Of frmHRZoneCalculator)()
             Assert.Equal("Male", frm.cmbGender.Text)
             frm.txtAge.Text = "40"
@@ -182,6 +207,20 @@ Public Class CalculatorTests
             frm.rbUK.Checked = True
             Assert.Equal("172", frm.lblMax90High.Text)
 
+            ' An age that is not a number is reported, and so is a resting rate cleared before
+            ' another formula is chosen.
+            frm.txtAge.Text = "4O"
+            ClickAnswering(frm.btnCalc, "Problem")
+            frm.txtAge.Text = "40"
+            frm.txtRHR.Text = ""
+            Using d As New DialogDriver
+                d.Answer("Problem", DialogResult.OK)
+                d.Answer("Problem", DialogResult.OK)
+                frm.rbLM.Checked = True
+                Assert.True(d.Pending < 2)
+            End Using
+            frm.txtRHR.Text = "60"
+
             ' Manual with no maximum entered is reported.
             Using d As New DialogDriver
                 d.Answer("Problem", DialogResult.OK)
@@ -189,6 +228,8 @@ Public Class CalculatorTests
                 frm.rbManual.Checked = True
                 Assert.True(d.Pending < 2)
             End Using
+            frm.txtMHRManual.Text = "19O"
+            ClickAnswering(frm.btnCalc, "Problem")
             frm.txtMHRManual.Text = "190"
             frm.btnCalc.PerformClick()
             Assert.Equal("190", frm.lblMax90High.Text)
@@ -224,6 +265,11 @@ Public Class CalculatorTests
             Assert.Equal("114.2", frm.lblGI.Text)
 
             frm.txtRear.Text = ""
+            ClickAnswering(frm.btnCompute, "Problem")
+            frm.txtRear.Text = "0"
+            ClickAnswering(frm.btnCompute, "Problem")
+            frm.txtRear.Text = "13"
+            frm.txtWheel.Text = "27in"
             ClickAnswering(frm.btnCompute, "Problem")
         End Using
         Using frm As frmComputeGearInches = Open(Of frmComputeGearInches)(False)
@@ -324,6 +370,10 @@ Public Class CalculatorTests
             frm.txtHum.Text = "50"
             ClickAnswering(frm.btnCompute, "Problem")
             Assert.Equal("76.9", frm.lblHI.Text)
+
+            frm.txtTemp.Text = ""
+            ClickAnswering(frm.btnCompute, "Problem")
+            Assert.Equal("", frm.lblHI.Text)
         End Using
         ' 35 C is 95 F, which at 50% feels like 105.2 F, or 40.7 C.
         Using frm As frmHeatIndex = Open(Of frmHeatIndex)(False)
