@@ -69,8 +69,8 @@ Module modBLProcs
     End Function
 
     Public Function NoNullNumber(ByVal vIn As Object) As Double
-        ' #### to return a 0 if the input object is a nothing
-        If String.IsNullOrEmpty(CStr(vIn)) Then
+        ' #### to return a 0 if the input object is a nothing or a database null
+        If IsDBNull(vIn) OrElse String.IsNullOrEmpty(CStr(vIn)) Then
             Return 0
         Else
             Return Convert.ToDouble(vIn)
