@@ -16,17 +16,6 @@ Public Class CalculatorTests
         Return frm
     End Function
 
-    ''' <summary>
-    ''' Clicks btn and answers OK to the one message it must show, captioned sCaption.
-    ''' </summary>
-    Private Shared Sub ClickAnswering(ByVal btn As Button, ByVal sCaption As String)
-        Using d As New DialogDriver
-            d.Answer(sCaption, DialogResult.OK)
-            btn.PerformClick()
-            Assert.Equal(0, d.Pending)
-        End Using
-    End Sub
-
     <Fact>
     Public Sub RateTimeDistanceAnswersEachQuestion()
         Using frm As frmRTD = Open(Of frmRTD)()

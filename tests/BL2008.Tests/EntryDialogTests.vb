@@ -174,11 +174,7 @@ Public Class EntryDialogTests
             Assert.Equal("0.09 kg", c.lblFat.Text)
             ' A zero speed, which the ride time is divided by, counts as missing.
             c.txtAvgSpeed.Text = "0"
-            Using d As New DialogDriver
-                d.Answer("Problem", DialogResult.OK)
-                c.btnCompute.PerformClick()
-                Assert.Equal(0, d.Pending)
-            End Using
+            ClickAnswering(c.btnCompute, "Problem")
         End Using
     End Sub
 

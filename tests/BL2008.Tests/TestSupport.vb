@@ -40,6 +40,17 @@ Friend Module TestSupport
         End Using
     End Function
 
+    ''' <summary>
+    ''' Clicks btn and answers OK to the one message it must show, captioned sCaption.
+    ''' </summary>
+    Friend Sub ClickAnswering(ByVal btn As Button, ByVal sCaption As String)
+        Using d As New DialogDriver
+            d.Answer(sCaption, DialogResult.OK)
+            btn.PerformClick()
+            Assert.Equal(0, d.Pending)
+        End Using
+    End Sub
+
 End Module
 
 ''' <summary>
