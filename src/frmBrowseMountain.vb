@@ -336,7 +336,7 @@ Public Class frmBrowseMountain
 
 
     End Sub
-    Private Sub frmBrowseRoad_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub frmBrowseMountain_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' Keeps the grid width tied to the form width as the form is resized.
         DataGridView1.Width = Me.Width - 18
     End Sub

@@ -1,7 +1,7 @@
 Public Class frmBrowsePersonal
     Dim txt2print As String
 
-    Private Sub frmPersonal1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBrowsePersonal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.PersonalTableAdapter.Fill(Me.PersonalDataSet.Personal)
 
@@ -43,7 +43,7 @@ Public Class frmBrowsePersonal
 
     End Sub
 
-    Private Sub frmPersonal1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
+    Private Sub frmBrowsePersonal_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Resize
 
         DataGridView1.Width = Me.Width - 18
 

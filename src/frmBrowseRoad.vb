@@ -1,6 +1,6 @@
 Public Class frmBrowseRoad
 
-    Private Sub frmBrowseLog_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmBrowseRoad_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim LastRow As Integer
 
         'remove columns not being used

@@ -5,7 +5,7 @@ Public Class frmCaloriesHR
     ''' </summary>
     Public lCaloriesBurned As Long
 
-    Private Sub CaloriesHR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub frmCaloriesHR_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         cmbGender.Text = frmStart.cOptions.Gender
     End Sub
     Private Sub btnDone_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDone.Click

@@ -1,7 +1,7 @@
 Public Class frmEnterPersonal
     Public bNew As Boolean
 
-    Private Sub frmPersonal2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmEnterPersonal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' 219 is the same top the designer gives the buttons.
         Dim b = New clsPlaceButtons(Me, 219)
 
