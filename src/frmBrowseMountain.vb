@@ -110,7 +110,7 @@ Public Class frmBrowseMountain
         REM populate frmEnterRide parameters and call it as a dialog
 
         frmEnterRide.bRoad = False
-        frmEnterRide.bNewRoute = True
+        frmEnterRide.bNewRide = True
         frmEnterRide.btnDelete.Visible = False
         ' The dialog result is held as an integer. 1 is OK, 2 is Cancel and 3 is Abort.
         status = frmEnterRide.ShowDialog()
@@ -151,7 +151,7 @@ Public Class frmBrowseMountain
         REM populate frmEnterRide parameters and call it as a dialog
 
         frmEnterRide.bRoad = False
-        frmEnterRide.bNewRoute = False
+        frmEnterRide.bNewRide = False
         oldrow = DataGridView1.CurrentRow
         ' Only the position is kept. After the refill, the row at this index is reselected whether
         ' or not it holds the edited ride.

@@ -88,7 +88,7 @@ Public Class frmBrowseRoad
 
         frm = New frmEnterRide
         frm.bRoad = True
-        frm.bNewRoute = True   'this turns off checking for route on open
+        frm.bNewRide = True   'a new ride starts on today's date and is saved with an INSERT
         frm.btnDelete.Visible = False
 
         rc = frm.ShowDialog()
@@ -117,7 +117,7 @@ Public Class frmBrowseRoad
         frm = New frmEnterRide
 
         frm.bRoad = True
-        frm.bNewRoute = False
+        frm.bNewRide = False
 
         row = Me.DataGridView1.CurrentRow
         ' The index is kept because Fill rebuilds every row. After the refill, whichever ride sits

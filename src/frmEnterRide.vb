@@ -1,6 +1,6 @@
 Imports System.Data.OleDb
 Public Class frmEnterRide
-    Public bNewRoute As Boolean = True
+    Public bNewRide As Boolean = True
     Public bRoad As Boolean = True
     Dim tblName As String
     Dim clsFld As New clsLogFields
@@ -115,7 +115,7 @@ Public Class frmEnterRide
         Me.Height = nextY + btnOK.Height + 45
         ' check which type of bike ride this is
         clsOptions = Nothing
-        ' bRoad and bNewRoute are read only here, so the caller must set them before the form
+        ' bRoad and bNewRide are read from here on, so the caller must set them before the form
         ' loads. tblName is one of two fixed table names and is reused by every later query.
         If bRoad Then
             Me.Text = "Enter a Road Ride"
@@ -128,7 +128,7 @@ Public Class frmEnterRide
         End If
         ' Only a new ride gets today's date and a zero time. Otherwise the controls keep whatever
         ' the caller put in them.
-        If bNewRoute Then ' new ride
+        If bNewRide Then ' new ride
             dtDate.Value = Now.Date
             txtHH.Text = "00"
             txtMM.Text = "00"
@@ -258,7 +258,7 @@ Public Class frmEnterRide
         ' question marks. The list is form-level, so it is emptied here so that an earlier attempt
         ' cannot leave parameters in front of this one.
         sqlParams.Clear()
-        If bNewRoute Then
+        If bNewRide Then
             sSQL = "INSERT INTO " & tblName & " (RideDate, Distance, RideTime, AvgSpeed "
             sSQL1 = ") VALUES ("
             sSQL1 = sSQL1 & "?, "

@@ -68,7 +68,7 @@ Public Class ProgramTests
         Assert.True(frm.cOptions.Notes)
         Assert.False(frm.cOptions.Weather)
         ' The ride entry form, opened as the road log's Add opens it, shows the groups chosen.
-        Dim r As New frmEnterRide With {.bRoad = True, .bNewRoute = True}
+        Dim r As New frmEnterRide With {.bRoad = True, .bNewRide = True}
         r.Show()
         Assert.False(r.gbWeather.Visible)
         Assert.True(r.txtNotes.Visible)
