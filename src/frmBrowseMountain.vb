@@ -112,13 +112,12 @@ Public Class frmBrowseMountain
         frmEnterRide.bRoad = False
         frmEnterRide.bNewRide = True
         frmEnterRide.btnDelete.Visible = False
-        ' The dialog result is held as an integer. 1 is OK, 2 is Cancel and 3 is Abort.
         status = frmEnterRide.ShowDialog()
 
-        REM if status = 1 then a new ride was added!  refresh the data from database
+        REM if status is OK then a new ride was added!  refresh the data from database
         REM and reposition the current cell onto the newly entered row
 
-        If status = 1 Then
+        If status = DialogResult.OK Then
             dt = frmEnterRide.dtDate.Value
             frmEnterRide.Close()
             Me.TblLogMountainTableAdapter.Fill(Me.OffRoadDataSet.tblLogMountain)
@@ -199,16 +198,16 @@ Public Class frmBrowseMountain
 
         status = frmEnterRide.ShowDialog()
 
-        REM if status = 2 then user clicked cancel, do nothing
-        REM is status = 3 then a ride was deleted
-        REM if status <> 2 then a ride was edited - refresh the data from database
+        REM if status is Cancel then user clicked cancel, do nothing
+        REM if status is Abort then a ride was deleted
+        REM otherwise a ride was edited - refresh the data from database
         REM and reposition the current cell onto the newly altered row
 
-        If status = 2 Then
+        If status = DialogResult.Cancel Then
             Exit Sub
         End If
 
-        If status = 3 Then
+        If status = DialogResult.Abort Then
             Me.TblLogMountainTableAdapter.Fill(Me.OffRoadDataSet.tblLogMountain)
             ' After deleting the only remaining ride, RowCount - 1 is -1 and Rows(-1) throws. The
             ' empty Catch leaves the grid with no current cell.

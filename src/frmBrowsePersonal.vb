@@ -52,13 +52,13 @@ Public Class frmBrowsePersonal
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
         Dim x As New frmEnterPersonal
-        Dim bDone As Integer
+        Dim iResult As Integer
         Dim dt As Date
 
         x.bNew = True
-        bDone = x.ShowDialog
+        iResult = x.ShowDialog
 
-        If bDone = 1 Then
+        If iResult = DialogResult.OK Then
             dt = x.dtDate.Value
             x.Close()
             Me.PersonalTableAdapter.Fill(Me.PersonalDataSet.Personal)
@@ -78,7 +78,7 @@ Public Class frmBrowsePersonal
 
         Dim x As New frmEnterPersonal
         Dim row As DataGridViewRow
-        Dim rownumber, bCancel, response As Integer
+        Dim rownumber, iResult As Integer
 
         row = DataGridView1.CurrentRow
         If row Is Nothing Then
@@ -91,13 +91,13 @@ Public Class frmBrowsePersonal
         x.txtRestPulse.Text = row.Cells("pulse").Value
         x.txtBP.Text = row.Cells("bloodPressure").Value
         x.txtKeyNumber.Text = row.Cells("keyOrder").Value
-        bCancel = x.ShowDialog
-        If bCancel = 2 Then
+        iResult = x.ShowDialog
+        If iResult = DialogResult.Cancel Then
             Exit Sub
         End If
         Dim lastRow As Integer
-        ' A result of 3 (DialogResult.Abort) selects the last row instead of the edited one.
-        If bCancel = 3 Then
+        ' Abort, returned on delete, selects the last row instead of the edited one.
+        If iResult = DialogResult.Abort Then
             Me.PersonalTableAdapter.Fill(Me.PersonalDataSet.Personal)
             lastRow = DataGridView1.RowCount - 1
             ' Deleting the only entry leaves no row to select.

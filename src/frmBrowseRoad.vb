@@ -92,8 +92,7 @@ Public Class frmBrowseRoad
         frm.btnDelete.Visible = False
 
         rc = frm.ShowDialog()
-        ' rc holds the DialogResult value: 1 is OK, 2 is Cancel, 3 is Abort.
-        If rc = 1 Then  'this will be if you did a save because it is an add
+        If rc = DialogResult.OK Then  'this will be if you did a save because it is an add
             dt = frm.dtDate.Value
             frm.Close()
             Me.TblLogRoadTableAdapter.Fill(Me.RoadDataSet.tblLogRoad)
@@ -163,9 +162,9 @@ Public Class frmBrowseRoad
         frm.txtKeyNumber.Text = CStr(row.Cells("keyorder").Value)
 
         rc = frm.ShowDialog()
-        If rc = 2 Then  ' return code 2 is cancel
+        If rc = DialogResult.Cancel Then
             Exit Sub
-        ElseIf rc = 3 Then  ' 3 is delete, move to last row
+        ElseIf rc = DialogResult.Abort Then  ' Abort is delete, move to last row
             Me.TblLogRoadTableAdapter.Fill(Me.RoadDataSet.tblLogRoad)
             ' After deleting the only ride, RowCount - 1 is -1 and indexing it throws, which is
             ' caught here.
@@ -175,7 +174,7 @@ Public Class frmBrowseRoad
             Catch ex As Exception
 
             End Try
-        Else   'return code for save is 1
+        Else   'return code for save is OK
             Me.TblLogRoadTableAdapter.Fill(Me.RoadDataSet.tblLogRoad)
             Me.DataGridView1.CurrentCell = Me.DataGridView1.Rows(rowPos).Cells(0)
         End If

@@ -35,8 +35,8 @@ Public Class frmBrowseRoutes
         f = New frmRoutes
         f.bNewEntry = True
         r = f.ShowDialog
-        ' 1 is DialogResult.OK; the table is reloaded only when the route form reports a save.
-        If r = 1 Then
+        ' The table is reloaded only when the route form reports a save.
+        If r = DialogResult.OK Then
             Me.TblRoutesTableAdapter.Fill(Me.RoutesDataSet.tblRoutes)
         End If
         f.Close()
@@ -83,8 +83,8 @@ Public Class frmBrowseRoutes
         f.OldRoute = dgR.Cells("route").Value
         f.txtRoute.Text = dgR.Cells("route").Value
         r = f.ShowDialog
-        ' 2 is DialogResult.Cancel, so nothing changed and the grid is left as it is.
-        If r = 2 Then
+        ' Cancel changed nothing and the grid is left as it is.
+        If r = DialogResult.Cancel Then
             f.Close()
             Exit Sub
         End If

@@ -26,8 +26,8 @@ Public Class frmBrowseTrainer
         frm.btnDelete.Visible = False
         ret = frm.ShowDialog()
 
-        ' Result 1 is DialogResult.OK. The date is read before Close.
-        If ret = 1 Then
+        ' The date is read before Close.
+        If ret = DialogResult.OK Then
             sessionDate = frm.dtDate.Value
             frm.Close()
             Me.TrainersTableAdapter.Fill(Me.TrainersDataSet.Trainers)
@@ -75,12 +75,12 @@ Public Class frmBrowseTrainer
         frm.txtNotes.Text = NoNullString(rw.Cells("comments").Value)
         frm.txtKeyNumber.Text = rw.Cells("keyorder").Value
         ret = frm.ShowDialog()
-        If ret = 2 Then
+        If ret = DialogResult.Cancel Then
             Exit Sub
         End If
-        ' Result 3 is DialogResult.Abort, which the entry form returns on delete. The row count
+        ' The entry form returns Abort on delete. The row count
         ' has changed, so the last row is selected.
-        If ret = 3 Then  'deleted session
+        If ret = DialogResult.Abort Then  'deleted session
             Me.TrainersTableAdapter.Fill(Me.TrainersDataSet.Trainers)
             lastRowIndex = dgBrowse.RowCount - 1
             If lastRowIndex > 0 Then

@@ -76,13 +76,13 @@ Public Class frmEnterPersonal
         Dim sSQL As String
         Dim cmd As OleDb.OleDbCommand
         Dim conn As OleDb.OleDbConnection
-        Dim i As Integer
+        Dim iAnswer As Integer
 
-        i = MessageBox.Show("Are you sure you want to delete this entry", "Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+        iAnswer = MessageBox.Show("Are you sure you want to delete this entry", "Confirm", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 
-        ' 7 is DialogResult.No. Setting Cancel here replaces the button's Abort, so the caller
+        ' Setting Cancel here replaces the button's Abort, so the caller
         ' does not take a declined delete as a deletion.
-        If i = 7 Then
+        If iAnswer = DialogResult.No Then
             Me.DialogResult = System.Windows.Forms.DialogResult.Cancel
             Exit Sub
         End If

@@ -501,11 +501,10 @@ Public Class frmEnterRide
 
     Private Sub btnRoute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRoute.Click
         Dim frmBr As New frmBrowseRoutes
-        Dim iRoute As Integer
-        iRoute = frmBr.ShowDialog
-        ' ShowDialog returns a DialogResult, and 1 is DialogResult.OK, so a route is taken only
-        ' when the browse form is accepted.
-        If iRoute = 1 Then
+        Dim iResult As Integer
+        iResult = frmBr.ShowDialog
+        ' A route is taken only when the browse form is accepted.
+        If iResult = DialogResult.OK Then
             txtRoute.Text = frmBr.sRoute.ToString
         End If
         frmBr.Close()
