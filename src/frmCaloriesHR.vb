@@ -13,7 +13,7 @@ Public Class frmCaloriesHR
     End Sub
     Private Sub ComputeCalories()
         Dim dWeight As Double
-        Dim lTime As Double
+        Dim dMinutes As Double
         Dim dCalPerMin As Double
         Dim iMaxHR As Integer
 
@@ -22,7 +22,7 @@ Public Class frmCaloriesHR
 
         '-- initialize
         dWeight = 0
-        lTime = 0
+        dMinutes = 0
         dCalPerMin = 0
         iMaxHR = 0
 
@@ -43,8 +43,8 @@ Public Class frmCaloriesHR
         If Len(Trim(txtSS.Text)) = 0 Then txtSS.Text = 0
 
         '-- convert time to minutes
-        lTime = Time2Min(txtHH.Text, txtMM.Text, txtSS.Text)
-        If lTime = 0 Then
+        dMinutes = Time2Min(txtHH.Text, txtMM.Text, txtSS.Text)
+        If dMinutes = 0 Then
             eMess("Please enter a time")
             Exit Sub
         End If
@@ -67,18 +67,18 @@ Public Class frmCaloriesHR
         lblCalMin.Text = FormatNumber(dCalPerMin, 3)
 
         '-- compute total calories
-        lblCalTotal.Text = FormatNumber((dCalPerMin * lTime), 0)      '-- total calories
+        lblCalTotal.Text = FormatNumber((dCalPerMin * dMinutes), 0)      '-- total calories
         ' This is read back from the label, so it holds the rounded total shown rather than the
         ' unrounded product.
         lCaloriesBurned = CLng(lblCalTotal.Text.ToString)
 
         '-- Fat
         If frmStart.cOptions.Imperial = True Then
-            lblFat.Text = FormatNumber(((dCalPerMin * lTime) / 3500), 2)      '-- imperial
+            lblFat.Text = FormatNumber(((dCalPerMin * dMinutes) / 3500), 2)      '-- imperial
         Else
             ' 3500 calories per pound divided by 0.453592 kilograms per pound gives calories per
             ' kilogram of fat, about 7716.
-            lblFat.Text = FormatNumber(((dCalPerMin * lTime) / (3500 / 0.453592)), 2)   '-- metric
+            lblFat.Text = FormatNumber(((dCalPerMin * dMinutes) / (3500 / 0.453592)), 2)   '-- metric
         End If
 
         '-- Find the Max HR
@@ -135,13 +135,13 @@ Public Class frmCaloriesHR
 
     End Sub
     Private Sub btnInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInfo.Click
-        Dim sBadChars As String
+        Dim sInfo As String
 
-        sBadChars = "Maximum heart rate is computed using the U.K. Researchers which is for a:" & vbCrLf
-        sBadChars = sBadChars & "Male:" & vbTab & "202 - (0.55 * age)" & vbCrLf
-        sBadChars = sBadChars & "Female:" & vbTab & "216 - (1.09 * age)"
+        sInfo = "Maximum heart rate is computed using the U.K. Researchers which is for a:" & vbCrLf
+        sInfo = sInfo & "Male:" & vbTab & "202 - (0.55 * age)" & vbCrLf
+        sInfo = sInfo & "Female:" & vbTab & "216 - (1.09 * age)"
 
-        MessageBox.Show(sBadChars, "How Max HR is computed", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MessageBox.Show(sInfo, "How Max HR is computed", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
     End Sub
 

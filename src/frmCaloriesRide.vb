@@ -27,14 +27,14 @@ Public Class frmCaloriesRide
         End If
 
         ' Ride minutes from distance and speed, e.g. 15 * 60 / 15 = 60.
-        Dim dHours As Double = CType(CType(txtDistance.Text.ToString, Double) * 60 / CType(txtAvgSpeed.Text.ToString, Double), Double)
+        Dim dMinutes As Double = CType(txtDistance.Text.ToString, Double) * 60 / CType(txtAvgSpeed.Text.ToString, Double)
         ' Rate per minute per pound rises exponentially with speed, e.g. at 15: 0.01418 * e^1.38 -
         ' 0.0003 ≈ 0.0561.
-        Dim dCalPerMinPerPound As Double = CType(0.01418 * Math.Exp(0.092 * CType(txtAvgSpeed.Text.ToString, Double)), Double)
+        Dim dCalPerMinPerPound As Double = 0.01418 * Math.Exp(0.092 * CType(txtAvgSpeed.Text.ToString, Double))
         dCalPerMinPerPound = dCalPerMinPerPound - 0.0003
 
         ' Rider plus bike weight, times minutes, times rate, e.g. 200 * 60 * 0.0561 ≈ 673.
-        lCaloriesBurned = CType((CType(txtWeight.Text.ToString, Double) + CType(txtBikeWeight.Text.ToString, Double)) * dHours * dCalPerMinPerPound, Long)
+        lCaloriesBurned = CType((CType(txtWeight.Text.ToString, Double) + CType(txtBikeWeight.Text.ToString, Double)) * dMinutes * dCalPerMinPerPound, Long)
         lblCalories.Text = FormatNumber(lCaloriesBurned, 0)
         If frmStart.cOptions.Imperial Then
             lblFat.Text = FormatNumber(lCaloriesBurned / 3500, 2) & " lb"

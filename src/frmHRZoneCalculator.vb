@@ -61,12 +61,11 @@ Public Class frmHRZoneCalculator
                 eMess("You must enter your Max Heart Rate manually to proceed")
                 Return
             End If
-            FillInZones(CStr(CDbl(Me.txtMHRManual.Text)))
+            FillInZones(Me.txtMHRManual.Text)
         End If
     End Sub
-    Private Sub FillInZones(ByVal dMax As String)
-        dMax = CStr(CDbl(dMax))
-        Dim dDiff As Double = CDbl(dMax) - CDbl(Me.txtRHR.Text)
+    Private Sub FillInZones(ByVal dMax As Double)
+        Dim dDiff As Double = dMax - CDbl(Me.txtRHR.Text)
         Me.lblWHR60Low.Text = FormatNumber(dDiff * 0.6 + CDbl(txtRHR.Text), 0)
         Me.lblWHR60High.Text = FormatNumber(dDiff * 0.69 + CDbl(txtRHR.Text), 0)
         Me.lblWHR70Low.Text = FormatNumber(dDiff * 0.7 + CDbl(txtRHR.Text), 0)
@@ -79,16 +78,16 @@ Public Class frmHRZoneCalculator
         ' of 180.
         Me.lblWHR90High.Text = FormatNumber(dDiff + CDbl(txtRHR.Text), 0)
 
-        Me.lblMax60Low.Text = FormatNumber(CDbl(dMax) * 0.6, 0)
-        Me.lblMax60High.Text = FormatNumber(CDbl(dMax) * 0.69, 0)
+        Me.lblMax60Low.Text = FormatNumber(dMax * 0.6, 0)
+        Me.lblMax60High.Text = FormatNumber(dMax * 0.69, 0)
 
-        Me.lblMax70Low.Text = FormatNumber(CDbl(dMax) * 0.7, 0)
-        Me.lblMax70High.Text = FormatNumber(CDbl(dMax) * 0.79, 0)
+        Me.lblMax70Low.Text = FormatNumber(dMax * 0.7, 0)
+        Me.lblMax70High.Text = FormatNumber(dMax * 0.79, 0)
 
-        Me.lblMax80Low.Text = FormatNumber(CDbl(dMax) * 0.8, 0)
-        Me.lblMax80High.Text = FormatNumber(CDbl(dMax) * 0.89, 0)
+        Me.lblMax80Low.Text = FormatNumber(dMax * 0.8, 0)
+        Me.lblMax80High.Text = FormatNumber(dMax * 0.89, 0)
 
-        Me.lblMax90Low.Text = FormatNumber(CDbl(dMax) * 0.9, 0)
+        Me.lblMax90Low.Text = FormatNumber(dMax * 0.9, 0)
         Me.lblMax90High.Text = FormatNumber(dMax, 0)
     End Sub
     ''' <summary>
@@ -96,12 +95,12 @@ Public Class frmHRZoneCalculator
     ''' range-checked here.
     ''' </summary>
     Private Function AOK() As Boolean
-        Dim MyE As String = ""
-        If Not IsNumeric(Me.txtAge.Text) Then MyE &= "Age is missing" & vbCrLf
-        If Len(Trim(Me.cmbGender.Text)) = 0 Then MyE &= "Gender is missing" & vbCrLf
-        If Not IsNumeric(Me.txtRHR.Text) Then MyE &= "Resting Heart Rate is missing"
-        If Len(Trim(MyE)) > 0 Then
-            eMess(MyE)
+        Dim sError As String = ""
+        If Not IsNumeric(Me.txtAge.Text) Then sError &= "Age is missing" & vbCrLf
+        If Len(Trim(Me.cmbGender.Text)) = 0 Then sError &= "Gender is missing" & vbCrLf
+        If Not IsNumeric(Me.txtRHR.Text) Then sError &= "Resting Heart Rate is missing"
+        If Len(Trim(sError)) > 0 Then
+            eMess(sError)
             Return False
         End If
         Return True
