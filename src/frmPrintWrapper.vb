@@ -187,20 +187,19 @@ Public Class frmPrintWrapper
     ''' the rest goes on to further sheets of the same job, so no line is lost.
     ''' </summary>
     Private Sub pDocument_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pDocument.PrintPage
-        Dim lineHeightInPixel As Integer
         Dim charsFittedOnPage As Integer
         Dim linesFilled As Integer
-        Dim printFont As Font = New Font("Courier New", CSng(10), FontStyle.Regular)
+        Dim printFont As Font = New Font("Courier New", 10, FontStyle.Regular)
         Dim printRectangle As RectangleF
         Dim strFormat As StringFormat
-        Dim pDocumentPaperSize As Integer
+        Dim pDocumentPaperHeight As Integer
         Dim pDocumentPaperWidth As Integer
         Dim pDocumentMarginLeft As Integer
         Dim pDocumentMarginTop As Integer
         Dim landscapeWidth As Integer
 
         With pDocument.DefaultPageSettings
-            pDocumentPaperSize = .PaperSize.Height _
+            pDocumentPaperHeight = .PaperSize.Height _
                                     - .Margins.Top - .Margins.Bottom
             pDocumentPaperWidth = .PaperSize.Width _
                                     - .Margins.Left - .Margins.Right
@@ -212,17 +211,16 @@ Public Class frmPrintWrapper
         ' Letter (850 x 1100 hundredths of an inch) and 100 margins all round, 900 high by 650
         ' wide becomes 650 high by 900 wide.
         If pDocument.DefaultPageSettings.Landscape Then
-            landscapeWidth = pDocumentPaperSize
-            pDocumentPaperSize = pDocumentPaperWidth
+            landscapeWidth = pDocumentPaperHeight
+            pDocumentPaperHeight = pDocumentPaperWidth
             pDocumentPaperWidth = landscapeWidth
         End If
 
 
-        lineHeightInPixel = CInt(pDocumentPaperSize / printFont.Height)
         ' The page is drawn in points, so that text lands where it is measured on every printer;
         ' 0.72 turns the hundredths of an inch above into points.
         e.Graphics.PageUnit = GraphicsUnit.Point
-        printRectangle = New RectangleF(pDocumentMarginLeft * 0.72F, pDocumentMarginTop * 0.72F, pDocumentPaperWidth * 0.72F, pDocumentPaperSize * 0.72F)
+        printRectangle = New RectangleF(pDocumentMarginLeft * 0.72F, pDocumentMarginTop * 0.72F, pDocumentPaperWidth * 0.72F, pDocumentPaperHeight * 0.72F)
         strFormat = New StringFormat(StringFormatFlags.LineLimit)
         e.Graphics.MeasureString(t2p, printFont, _
             printRectangle.Size, strFormat, _
