@@ -21,13 +21,13 @@ Public Class frmBrowsePersonal
 
     Private Sub btnFilterEntries_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFilterEntries.Click
 
-        Dim x As New frmSelect2Dates
-        If x.ShowDialog() <> DialogResult.OK Then Exit Sub
+        Dim frm As New frmSelect2Dates
+        If frm.ShowDialog() <> DialogResult.OK Then Exit Sub
 
         ' Both ends are inclusive. The picker values are read before Close.
-        Me.PersonalBindingSource.Filter = "enterDate >= #" & x.dpBeginDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "# and enterDate <= #" & x.dpEndDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "#"
+        Me.PersonalBindingSource.Filter = "enterDate >= #" & frm.dpBeginDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "# and enterDate <= #" & frm.dpEndDate.Value.ToString(Globalization.CultureInfo.InvariantCulture) & "#"
 
-        x.Close()
+        frm.Close()
 
     End Sub
 
@@ -51,16 +51,16 @@ Public Class frmBrowsePersonal
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
-        Dim x As New frmEnterPersonal
+        Dim frm As New frmEnterPersonal
         Dim iResult As Integer
         Dim dt As Date
 
-        x.bNew = True
-        iResult = x.ShowDialog
+        frm.bNew = True
+        iResult = frm.ShowDialog
 
         If iResult = DialogResult.OK Then
-            dt = x.dtDate.Value
-            x.Close()
+            dt = frm.dtDate.Value
+            frm.Close()
             Me.PersonalTableAdapter.Fill(Me.PersonalDataSet.Personal)
             ' The search runs from the bottom, so when several rows share the new date the last
             ' one is selected.
@@ -76,7 +76,7 @@ Public Class frmBrowsePersonal
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
 
-        Dim x As New frmEnterPersonal
+        Dim frm As New frmEnterPersonal
         Dim row As DataGridViewRow
         Dim rownumber, iResult As Integer
 
@@ -86,12 +86,12 @@ Public Class frmBrowsePersonal
         End If
         ' The index is kept because Fill rebuilds the rows and the current row is lost.
         rownumber = DataGridView1.CurrentCellAddress.Y
-        x.dtDate.Value = row.Cells("EnterDate").Value
-        x.txtWeight.Text = row.Cells("weight").Value
-        x.txtRestPulse.Text = row.Cells("pulse").Value
-        x.txtBP.Text = row.Cells("bloodPressure").Value
-        x.txtKeyNumber.Text = row.Cells("keyOrder").Value
-        iResult = x.ShowDialog
+        frm.dtDate.Value = row.Cells("EnterDate").Value
+        frm.txtWeight.Text = row.Cells("weight").Value
+        frm.txtRestPulse.Text = row.Cells("pulse").Value
+        frm.txtBP.Text = row.Cells("bloodPressure").Value
+        frm.txtKeyNumber.Text = row.Cells("keyOrder").Value
+        iResult = frm.ShowDialog
         If iResult = DialogResult.Cancel Then
             Exit Sub
         End If
@@ -156,7 +156,7 @@ Public Class frmBrowsePersonal
 
         Dim newPage As Boolean
         Dim tmpLine As New Collection
-        Dim x As frmPrintWrapper
+        Dim frm As frmPrintWrapper
         ' The counter starts at 60 so the first row prints a header. Each header sets it to 3 and
         ' every row adds 1, so a page holds 2 header lines and 57 data rows.
         Dim counter As Integer = 60
@@ -189,10 +189,10 @@ Public Class frmBrowsePersonal
             counter = counter + 1
         Next
 
-        x = New frmPrintWrapper
-        x.LoadText(tmpLine)
-        x.ShowDialog()
-        x.Close()
+        frm = New frmPrintWrapper
+        frm.LoadText(tmpLine)
+        frm.ShowDialog()
+        frm.Close()
 
     End Sub
 End Class

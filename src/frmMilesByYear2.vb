@@ -27,7 +27,7 @@ Public Class frmMilesbyYear2
         'For the title; MUST CHECK ITEM 0, the only item in the list
         Me.chtResults.Titles(0).Font = New Font("Times New Roman", 12, FontStyle.Bold)
         'Setting up the text output; once more through the list, right-to-left
-        Dim s As String, x As String
+        Dim s As String, sMiles As String
         If bRoad Then
             lbText.Items.Add("Road Bike Miles by Year (" & sFilt & ")")
         Else
@@ -37,12 +37,12 @@ Public Class frmMilesbyYear2
         ' Runs backwards so the newest year is listed first.
         For i = aMiles.Count - 1 To 0 Step -1
             s = aYrs(i) + "   "
-            x = FormatNumber(aMiles(i), 0) & " "
+            sMiles = FormatNumber(aMiles(i), 0) & " "
             ' Only the unit label follows the option; the sums are shown as stored.
-            x &= IIf(frmStart.cOptions.Imperial, "Miles", "KM")
+            sMiles &= IIf(frmStart.cOptions.Imperial, "Miles", "KM")
             ' Right-justifies to 12 characters so units line up in the fixed-width font. For
             ' example, "1,234 Miles" (11 characters) gets one leading space.
-            s &= RSet(x, 12)
+            s &= RSet(sMiles, 12)
             s &= " - " & FormatNumber(aDays(i), 0) & " days"
             lbText.Items.Add(s)
         Next
@@ -75,13 +75,13 @@ Public Class frmMilesbyYear2
 
         Else
             ' List box output
-            Dim hold As New frmTemp
+            Dim fTemp As New frmTemp
             Dim i As Integer
             For i = 0 To lbText.Items.Count - 1
-                hold.aHold.Add(lbText.Items.Item(i))
+                fTemp.aHold.Add(lbText.Items.Item(i))
             Next
-            hold.ShowDialog()
-            hold.Close()
+            fTemp.ShowDialog()
+            fTemp.Close()
         End If
 
     End Sub
